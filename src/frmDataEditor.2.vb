@@ -22,43 +22,43 @@ Partial Public Class frmDataEditor
     ''' here does not release them.
     ''' </summary>
     Public gtaCollars As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetCollars_RangeTableAdapter
-    Public gdtCollars As New Global.GarsavoSoftwareDataSet.spGetCollars_RangeDataTable
+    Public gdtCollars As New LanveDex.GarsavoSoftwareDataSet.spGetCollars_RangeDataTable
     'New Data variables
 
     '---------------
     Public gbAssayNew As Boolean = True
     Public gtaGetAssays As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetAssaysTableAdapter
-    Public gdtGetAssays As New Global.GarsavoSoftwareDataSet.spGetAssaysDataTable
+    Public gdtGetAssays As New LanveDex.GarsavoSoftwareDataSet.spGetAssaysDataTable
 
     '---------------
     Public gbAssaysGradesNew As Boolean = True
     Public gtaGetAssaysGrades As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetAssaysGradesTableAdapter
-    Public gdtGetAssaysGrades As New Global.GarsavoSoftwareDataSet.spGetAssaysGradesDataTable
+    Public gdtGetAssaysGrades As New LanveDex.GarsavoSoftwareDataSet.spGetAssaysGradesDataTable
 
     '---------------
     Public gbCoreInfoNew As Boolean = True
     Public gtaGetCoreInfo As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetCoreInfoTableAdapter
-    Public gdtGetCoreInfo As New Global.GarsavoSoftwareDataSet.spGetCoreInfoDataTable
+    Public gdtGetCoreInfo As New LanveDex.GarsavoSoftwareDataSet.spGetCoreInfoDataTable
 
     '---------------
     Public gbGeologyNew As Boolean = True
     Public gtaGetGeology As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetGeologyTableAdapter
-    Public gdtGetGeology As New Global.GarsavoSoftwareDataSet.spGetGeologyDataTable
+    Public gdtGetGeology As New LanveDex.GarsavoSoftwareDataSet.spGetGeologyDataTable
 
     '---------------
     Public gbRecoveryNew As Boolean = True
     Public gtaGetRecovery As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetRecoveryTableAdapter
-    Public gdtGetRecovery As New Global.GarsavoSoftwareDataSet.spGetRecoveryDataTable
+    Public gdtGetRecovery As New LanveDex.GarsavoSoftwareDataSet.spGetRecoveryDataTable
 
     '---------------
     Public gbStratNew As Boolean = True
     Public gtaGetStrat As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetStratigraphyTableAdapter
-    Public gdtGetStrat As New Global.GarsavoSoftwareDataSet.spGetStratigraphyDataTable
+    Public gdtGetStrat As New LanveDex.GarsavoSoftwareDataSet.spGetStratigraphyDataTable
 
     '---------------
     Public gbSurveyNew As Boolean = True
     Public gtaGetSurvey As New Global.LanveDex.GarsavoSoftwareDataSetTableAdapters.spGetSurveyDownholeTableAdapter
-    Public gdtGetSurvey As New Global.GarsavoSoftwareDataSet.spGetSurveyDownholeDataTable
+    Public gdtGetSurvey As New LanveDex.GarsavoSoftwareDataSet.spGetSurveyDownholeDataTable
 
 
     '---------------

@@ -69,15 +69,13 @@ Public Class frmSetupProjectsPhases
                 cnn.Open()
                 Dim cmd As New SqlCommand
                 cmd.Connection = cnn
-                cmd.CommandText = " EXEC spUpdateFarms @p0, @p1, @p2, @p3, @p4, @p5, 1 "
+                cmd.CommandText = " EXEC spUpdateProjectsPhases @p0, @p1, @p2, @p3, 1 "
                 ' Indexes 0 to 2 follow the designer column order (phaseCde, projectCde,
                 ' phaseDesc); hidden columns still hold values.
                 cmd.Parameters.AddWithValue("@p0", grdProjectsPhases(0, grdProjectsPhases.CurrentRow.Index).Value.ToString)
                 cmd.Parameters.AddWithValue("@p1", grdProjectsPhases(1, grdProjectsPhases.CurrentRow.Index).Value.ToString)
                 cmd.Parameters.AddWithValue("@p2", grdProjectsPhases(2, grdProjectsPhases.CurrentRow.Index).Value.ToString)
-                cmd.Parameters.AddWithValue("@p3", grdProjectsPhases(2, grdProjectsPhases.CurrentRow.Index).Value.ToString)
-                cmd.Parameters.AddWithValue("@p4", grdProjectsPhases(2, grdProjectsPhases.CurrentRow.Index).Value.ToString)
-                cmd.Parameters.AddWithValue("@p5", frmMain.guUserCde.ToString)
+                cmd.Parameters.AddWithValue("@p3", frmMain.guUserCde.ToString)
                 cmd.ExecuteNonQuery()
                 cnn.Close()
                 PopulateGrid()

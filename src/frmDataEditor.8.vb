@@ -195,7 +195,7 @@ Partial Public Class frmDataEditor
     ''' Only visible columns are written, in column index order, not display order. The last grid
     ''' row is skipped as the new-row placeholder.
     ''' </summary>
-    Private Sub ExportDataInGridToTextFile(ByRef pgGridToExport As DataGridView, ByRef psFileName As String)
+    Friend Sub ExportDataInGridToTextFile(ByRef pgGridToExport As DataGridView, ByRef psFileName As String)
         'exports the data in a datagridview to a text file, for importing into third party software
         Dim sExportText As System.IO.StreamWriter
         Dim sLine As String

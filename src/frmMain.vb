@@ -18,6 +18,14 @@ Public Class frmMain
         poForm.Focus()
     End Sub
 
+    Private Sub mnuDataEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDataEditor.Click
+        ShowChild(frmDataEditor)
+    End Sub
+
+    Private Sub mnuImportDataFromLabs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImportDataFromLabs.Click
+        ShowChild(frmImportDataFromLabs)
+    End Sub
+
     Private Sub mnuSetupLithology_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSetupLithology.Click
         ShowChild(frmSetupLithology)
     End Sub

@@ -40,11 +40,6 @@ Public Class frmSetupMineralsRangesEdit
             txtvTo.Focus()
             Exit Sub
         End If
-        If ldFrom > ldTo Then
-            MessageBox.Show("Please enter a Range From that is not greater than Range To.", Me.Text)
-            txtvFrom.Focus()
-            Exit Sub
-        End If
 
         Dim sqlConnection1 As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)
         Dim cmd As SqlCommand = New SqlCommand

@@ -45,10 +45,6 @@ Public Class frmSetupProjectsPhasesEdit
             txtPhase.Focus()
             Exit Sub
         End If
-        If guProjectCde = Guid.Empty Then
-            MessageBox.Show("Please select a project before adding a phase.", Me.Text)
-            Exit Sub
-        End If
 
         Dim sqlConnection1 As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)
         Dim cmd As SqlCommand = New SqlCommand

@@ -31,7 +31,7 @@ Partial Public Class frmDataEditor
             txtCollarDatumXY.Text = dr("datumXY").ToString
             txtCollarDatumZ.Text = dr("datumZ").ToString
             dtpCollarStart.Value = dr("startDtm")
-            dtpCollarStart.Value = dr("endDtm")
+            dtpCollarEnd.Value = dr("endDtm")
             cmbCollarProjectPhase.SelectedIndex = Me.cmbCollarProjectPhase.Items.IndexOf(dr("phaseDesc"))
             cmbCollarFarm.SelectedIndex = Me.cmbCollarFarm.Items.IndexOf(dr("farmDesc"))
             cmbCollarWP.SelectedIndex = Me.cmbCollarWP.Items.IndexOf(dr("workingPlaceDesc"))

@@ -668,7 +668,7 @@ Partial Public Class frmDataEditor
 
     Private Sub btnAssayGradeDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAssayGradeDelete.Click
 
-        Call DeleteAssay()
+        Call DeleteAssayGrade()
 
     End Sub
 

@@ -8,11 +8,11 @@ CREATE TABLE IF NOT EXISTS Users (
     userDtm      timestamp   NOT NULL DEFAULT now()
 );
 
--- Users that are not deleted, filtered by whichever argument is given.
+-- Users that are not deleted, filtered by whichever argument is given; userDesc is the name as lists show it.
 CREATE OR REPLACE FUNCTION spGetUsers(pUserCde uuid DEFAULT NULL, pUserName text DEFAULT NULL)
-RETURNS TABLE ("userCde" uuid, "userName" text)
+RETURNS TABLE ("userCde" uuid, "userName" text, "userDesc" text)
 LANGUAGE sql STABLE AS $$
-    SELECT u.userCde, u.userName
+    SELECT u.userCde, u.userName, u.userName
     FROM Users u
     WHERE NOT u.deleted
       AND (pUserCde IS NULL OR u.userCde = pUserCde)

@@ -55,13 +55,13 @@ Public Class frmSetupStratigraphyTypesEdit
             cmd.Parameters.AddWithValue("@StratId", lUse.ToString)
             cmd.Parameters.AddWithValue("@SNo", txtSNo.Text)
             cmd.Parameters.AddWithValue("@SType", txtSType.Text)
-            cmd.Parameters.AddWithValue("@PColor", oSW.CheckNull(txtPColor.Text, False))
+            cmd.Parameters.AddWithValue("@PColor", IIf(txtPColor.Text = "", DBNull.Value, txtPColor.Text))
             cmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString.ToString)
         Else
             cmd.CommandText = " spInsertStratigraphyTypes @SNo, @SType, @PColor, null, @UserCde "
             cmd.Parameters.AddWithValue("@SNo", txtSNo.Text)
             cmd.Parameters.AddWithValue("@SType", txtSType.Text)
-            cmd.Parameters.AddWithValue("@PColor", oSW.CheckNull(txtPColor.Text, False))
+            cmd.Parameters.AddWithValue("@PColor", IIf(txtPColor.Text = "", DBNull.Value, txtPColor.Text))
             cmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
         End If
         Try
@@ -83,6 +83,8 @@ Public Class frmSetupStratigraphyTypesEdit
                 ' Now close the file.
                 strm.Close()
 
+                ' A new type's code is looked up by its description so the image reaches it.
+                If gbNew Then lUse = oSW.GetStratigraphyTypeCde(txtSType.Text)
                 Dim taAdapter As New GarsavoSoftwareDataSetTableAdapters.spUpdateStratigraphyTypesImageTableAdapter
                 taAdapter.GetData(lUse, byt_ImageBytes)
 

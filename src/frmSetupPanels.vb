@@ -75,10 +75,10 @@ Public Class frmSetupPanels
 
         If oReader.HasRows = True Then
             oReader.Read()
+            txtPanel.Text = oReader.Item("panelDesc").ToString()
         End If
 
         gbSaved = True
-        txtPanel.Text = oReader.Item("panelDesc").ToString()
         btnNew.Enabled = gbSaved
         btnSave.Enabled = Not gbSaved
         btnDelete.Enabled = (cmbPanel.Text <> "")

@@ -56,7 +56,7 @@ Public Class SetupTests
     End Sub
 
     Private Shared Function IsDeleted(ByVal psTable As String, ByVal psColumn As String, ByVal psText As String) As Boolean
-        Return CBool(Scalar("SELECT deleted FROM " & psTable & " WHERE " & psColumn & " = '" & psText & "'"))
+        Return CBool(Scalar("SELECT deleted FROM " & psTable & " WHERE " & psColumn & " = @p0", psText))
     End Function
 
     ' A small picture in a temp file, as the image buttons' file dialogs would give
@@ -161,8 +161,8 @@ Public Class SetupTests
                 .txtLithology.Text = "Banded Iron"
                 .picPImage.ImageLocation = lsPng
                 .btnSave.PerformClick()
-                Assert.Equal(Color.Red.ToArgb, CInt(Scalar("SELECT profileColor FROM Lithology WHERE lithologyDesc = 'Banded Iron'")))
-                Dim lbStored As Byte() = CType(Scalar("SELECT profileImage FROM Lithology WHERE lithologyDesc = 'Banded Iron'"), Byte())
+                Assert.Equal(Color.Red.ToArgb, CInt(Scalar("SELECT profileColor FROM Lithology WHERE lithologyDesc = @p0", "Banded Iron")))
+                Dim lbStored As Byte() = CType(Scalar("SELECT profileImage FROM Lithology WHERE lithologyDesc = @p0", "Banded Iron"), Byte())
                 Assert.Equal(lbPng, lbStored.Take(lbPng.Length).ToArray)
 
                 Pick(.cmbLithology, "Banded Iron", True)
@@ -194,8 +194,8 @@ Public Class SetupTests
             Pump()
             Dim loGrid As DataGridView = Forms.frmSetupStratigraphyTypes.grdStratTypes
             Assert.Contains("Test Strat", Column(loGrid, 2))
-            Assert.Equal(Color.Blue.ToArgb, CInt(Scalar("SELECT profileColor FROM StratigraphyTypes WHERE stratDesc = 'Test Strat'")))
-            Dim lbStored As Byte() = CType(Scalar("SELECT profileImage FROM StratigraphyTypes WHERE stratDesc = 'Test Strat'"), Byte())
+            Assert.Equal(Color.Blue.ToArgb, CInt(Scalar("SELECT profileColor FROM StratigraphyTypes WHERE stratDesc = @p0", "Test Strat")))
+            Dim lbStored As Byte() = CType(Scalar("SELECT profileImage FROM StratigraphyTypes WHERE stratDesc = @p0", "Test Strat"), Byte())
             Assert.Equal(lbPng, lbStored.Take(lbPng.Length).ToArray)
 
             ' Edit shows the stored number, colour and picture, and saves the new name
@@ -274,7 +274,7 @@ Public Class SetupTests
                 Assert.Equal({"0-7.5:-65536"}, loRows(1))
                 Assert.Empty(loRows(2))
                 Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM MineralsRanges r JOIN Minerals m ON m.mineralCde = r.mineralCde " &
-                                             "WHERE m.mineralDesc = 'Silver' AND r.vTo = 7.5 AND r.deleted")))
+                                             "WHERE m.mineralDesc = @p0 AND r.vTo = @p1 AND r.deleted", "Silver", 7.5)))
             Finally
                 .Close()
             End Try
@@ -374,7 +374,7 @@ Public Class SetupTests
                 .txtOther.Text = "Stope A"
                 .btnSave.PerformClick()
                 Assert.Contains("No 1 Shaft-10 Level-North-Line 1-", Listed(.cmbWP))
-                Assert.Equal(True, Scalar("SELECT panelCde IS NULL AND levelCde IS NOT NULL FROM WorkingPlaces WHERE otherDesc = 'Stope A'"))
+                Assert.Equal(True, Scalar("SELECT panelCde IS NULL AND levelCde IS NOT NULL FROM WorkingPlaces WHERE otherDesc = @p0", "Stope A"))
 
                 Pick(.cmbWP, "No 1 Shaft-10 Level-North-Line 1-", True)
                 Assert.Equal({"No 1 Shaft", "10 Level", "North", "Line 1", ""},
@@ -444,7 +444,7 @@ Public Class SetupTests
                 Answer("Yes")
                 .btnDelete.PerformClick()
                 Assert.DoesNotContain("Pyrrhotite", Column(.grdFields, 1))
-                Assert.Equal(True, Scalar("SELECT deleted FROM GeologyUserDefined WHERE userDefinedDesc = 'Pyrrhotite' AND listNo = 2"))
+                Assert.Equal(True, Scalar("SELECT deleted FROM GeologyUserDefined WHERE userDefinedDesc = @p0 AND listNo = @p1", "Pyrrhotite", 2))
             Finally
                 .Close()
             End Try

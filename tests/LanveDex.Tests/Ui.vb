@@ -62,11 +62,16 @@ Friend Module Ui
         goAnswers.Dequeue()(loModal)
     End Sub
 
-    ' Runs a statement on the program's database and returns the first column of the first row
-    Public Function Scalar(ByVal psSql As String) As Object
+    ' Runs a statement on the program's database with the values as @p0, @p1, … and returns the
+    ' first column of the first row
+    Public Function Scalar(ByVal psSql As String, ByVal ParamArray poValues() As Object) As Object
         Using loConn As New SqlClient.SqlConnection(Forms.frmMain.gsDataConnectionString)
             loConn.Open()
-            Return New SqlClient.SqlCommand(psSql, loConn).ExecuteScalar()
+            Dim loCmd As New SqlClient.SqlCommand(psSql, loConn)
+            For i As Integer = 0 To poValues.Length - 1
+                loCmd.Parameters.AddWithValue("@p" & i, poValues(i))
+            Next
+            Return loCmd.ExecuteScalar()
         End Using
     End Function
 End Module

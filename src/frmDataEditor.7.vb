@@ -413,7 +413,8 @@ Partial Public Class frmDataEditor
     ''' Paginate through the records in the collar grid.
     ''' </summary>
     Private Overloads Sub PopulateForm_CollarsGrid()
-        'refill the collar grid
+        'refill the collar grid; unbound first, as Mono's grid does not follow a Clear and Fill of its bound table
+        grdCollars.DataSource = Nothing
         If pnlDataSets.Visible = False Then
             gtaCollars.Fill(gdtCollars, Nothing, Nothing)
         Else

@@ -159,10 +159,10 @@ Partial Public Class frmDataEditor
             ' ReadLine returns Nothing at end of file, and in VB Nothing = "" is True, so the loop
             ' stops at a blank line or at the end of the file.
             Do Until sBuffer = ""
-                sBuffer = sStreamReader.ReadLine
                 Dim saLine() As String
                 saLine = Split(sBuffer, ",")
                 Me.grdDesurvey.Rows.Add(saLine)
+                sBuffer = sStreamReader.ReadLine
             Loop
             sStreamReader.Close()
         Else

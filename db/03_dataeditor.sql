@@ -32,7 +32,7 @@ CREATE TABLE IF NOT EXISTS CoordinateSystems (
     deleted boolean NOT NULL DEFAULT false
 );
 INSERT INTO CoordinateSystems (coordSysDesc, userCde)
-SELECT s.v, (SELECT userCde FROM Users WHERE userName = 'admin' LIMIT 1) FROM (VALUES ('WGS84 geographic'), ('Hartebeesthoek94 Lo27'), ('Hartebeesthoek94 Lo29'), ('Local mine grid')) s(v)
+SELECT s.v, (SELECT userCde FROM Users WHERE userName = 'admin' LIMIT 1) FROM (VALUES ('WGS84 geographic'), ('Hart94 Lo27'), ('Hart94 Lo29'), ('Local mine grid')) s(v)
 WHERE NOT EXISTS (SELECT 1 FROM CoordinateSystems x WHERE x.coordSysDesc = s.v);
 
 CREATE OR REPLACE FUNCTION spGetCoordinateSystems(pCde uuid DEFAULT NULL, pDesc text DEFAULT NULL)
@@ -783,7 +783,7 @@ LANGUAGE sql STABLE AS $$
            pc.colouringDesc, pw.weatheringDesc, g.maxPebbleSize, pr.roundnessDesc, ps.sortingDesc, pk.packingDesc,
            pa.assemblageDesc, g.amount, pm.maturityDesc, g.largestPebbles, pp.positionDesc, mt.mineralTypeDesc,
            g.maxSize, po.occurrenceDesc, pg.gradingDesc, pt.contactDesc, g.sandSiltFraction, g.unitNo,
-           st.stratDesc::text, g.stratTypeCde
+           COALESCE(st.stratDesc::text, ''), g.stratTypeCde
     FROM Geology g
     JOIN Collars c ON c.collarCde = g.collarCde AND NOT c.deleted
     LEFT JOIN UnitsOfMeasure u ON u.uomCde = g.uomCde

@@ -125,7 +125,7 @@ Partial Public Class frmDataEditor
             Call PopulateForm_CollarsGrid()
             giCollarRowEnd = giCollarRowStart + Val(txtCollarRange.Text)
             Call PopulateForm_CollarsGrid()
-            If pnlDataSetInUse.Visible = True Then
+            If pnlDataSets.Visible = False Then
                 Call ApplyFilter("Collars", gdtCollars, grdCollars)
             End If
         End If
@@ -145,7 +145,7 @@ Partial Public Class frmDataEditor
     End Sub
 
     Private Sub btnGeologyFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGeologyFilter.Click
-        If pnlDataSetInUse.Visible = True Then
+        If pnlDataSets.Visible = False Then
             Call SetFilter_Geology()
             Call ApplyFilter("Geology", gdtGetGeology, grdGeology)
         Else
@@ -154,7 +154,7 @@ Partial Public Class frmDataEditor
     End Sub
 
     Private Sub btnRecoveryFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecoveryFilter.Click
-        If pnlDataSetInUse.Visible = True Then
+        If pnlDataSets.Visible = False Then
             Call SetFilter_Recovery()
             Call ApplyFilter("Recovery", gdtGetRecovery, grdRecovery)
         Else
@@ -163,7 +163,7 @@ Partial Public Class frmDataEditor
     End Sub
 
     Private Sub btnStratFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStratFilter.Click
-        If pnlDataSetInUse.Visible = True Then
+        If pnlDataSets.Visible = False Then
             Call SetFilter_Strat()
             Call ApplyFilter("Stratigraphy", gdtGetStrat, grdStrat)
         Else
@@ -172,7 +172,7 @@ Partial Public Class frmDataEditor
     End Sub
 
     Private Sub btnSurveyFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSurveyFilter.Click
-        If pnlDataSetInUse.Visible = True Then
+        If pnlDataSets.Visible = False Then
             Call SetFilter_Survey()
             Call ApplyFilter("Survey", gdtGetSurvey, grdSurvey)
         Else
@@ -183,6 +183,26 @@ Partial Public Class frmDataEditor
     Private Sub btnCoreViewAndSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCoreViewAndSort.Click
         ' gsType must be set before ShowDialog so the dialog knows which section it is sorting.
         frmDataEditorViewAndSort.gsType = "CoreInfo"
+        frmDataEditorViewAndSort.ShowDialog()
+    End Sub
+
+    Private Sub btnGeologyViewAndSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGeologyViewAndSort.Click
+        frmDataEditorViewAndSort.gsType = "Geology"
+        frmDataEditorViewAndSort.ShowDialog()
+    End Sub
+
+    Private Sub btnRecoveryViewAndSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecoveryViewAndSort.Click
+        frmDataEditorViewAndSort.gsType = "Recovery"
+        frmDataEditorViewAndSort.ShowDialog()
+    End Sub
+
+    Private Sub btnStratViewAndSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStratViewAndSort.Click
+        frmDataEditorViewAndSort.gsType = "Stratigraphy"
+        frmDataEditorViewAndSort.ShowDialog()
+    End Sub
+
+    Private Sub btnSurveyViewAndSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSurveyViewAndSort.Click
+        frmDataEditorViewAndSort.gsType = "Survey"
         frmDataEditorViewAndSort.ShowDialog()
     End Sub
 

@@ -84,6 +84,7 @@ Partial Public Class frmDataEditor
     Private Sub PopulateForm_AssaysGrid()
 
         guCollarCde = grdCollars(0, grdCollars.CurrentRow.Index).Value
+        grdAssays.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetAssays.Fill(gdtGetAssays, Nothing, guCollarCde)
 
         grdAssays.DataSource = gdtGetAssays
@@ -99,6 +100,7 @@ Partial Public Class frmDataEditor
 
     Private Sub PopulateForm_AssaysGradesGrid()
 
+        grdAssaysGrades.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetAssaysGrades.Fill(gdtGetAssaysGrades, Nothing, guAssayCde)
 
         grdAssaysGrades.DataSource = gdtGetAssaysGrades
@@ -297,8 +299,11 @@ Partial Public Class frmDataEditor
 
             While dr.Read
 
+                sWhereClause = dr("operatorType")
+                sWhereClause = sWhereClause.Substring(sWhereClause.IndexOf("(") + 1, sWhereClause.Length - sWhereClause.IndexOf("(") - 1)
+                sWhereClause = sWhereClause.Substring(0, sWhereClause.Length - 1)
                 sUserFilter = sUserFilter & " OR "
-                sUserFilter = sUserFilter + "[" + dr("attributeName") + "] " + sWhereClause + " " + dr("filterValue")
+                sUserFilter = sUserFilter + "[" + dr("attributeName") + "] " + sWhereClause + " '" + dr("filterValue") + "'"
 
             End While
             dr.Close()
@@ -333,8 +338,11 @@ Partial Public Class frmDataEditor
 
             While dr.Read
 
+                sWhereClause = dr("operatorType")
+                sWhereClause = sWhereClause.Substring(sWhereClause.IndexOf("(") + 1, sWhereClause.Length - sWhereClause.IndexOf("(") - 1)
+                sWhereClause = sWhereClause.Substring(0, sWhereClause.Length - 1)
                 sUserFilter = sUserFilter & " OR "
-                sUserFilter = sUserFilter + "[" + dr("attributeName") + "] " + sWhereClause + " " + dr("filterValue")
+                sUserFilter = sUserFilter + "[" + dr("attributeName") + "] " + sWhereClause + " '" + dr("filterValue") + "'"
 
             End While
             dr.Close()
@@ -391,6 +399,7 @@ Partial Public Class frmDataEditor
     Private Sub PopulateForm_CoreInfoGrid()
 
         guCollarCde = grdCollars(0, grdCollars.CurrentRow.Index).Value
+        grdCoreInfo.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetCoreInfo.Fill(gdtGetCoreInfo, Nothing, guCollarCde, Nothing, Nothing)
 
         grdCoreInfo.DataSource = gdtGetCoreInfo

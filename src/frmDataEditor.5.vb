@@ -69,6 +69,7 @@ Partial Public Class frmDataEditor
     Private Sub PopulateForm_GeologyGrid()
         Dim nuGeologyCde As New Nullable(Of Guid)
         guCollarCde = grdCollars.Item(0, grdCollars.CurrentRow.Index).Value
+        grdGeology.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetGeology.Fill(gdtGetGeology, nuGeologyCde, guCollarCde)
         grdGeology.DataSource = gdtGetGeology
         grdGeology.Refresh()

@@ -34,7 +34,7 @@ Partial Public Class frmDataEditor
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetPebbleGradingCde(cmbGeologyGrading.Text).ToString, True) & ", " _
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetPebbleContactCde(cmbGeologyContact.Text).ToString, True) & ", " _
                                              & goGarsavoSoftware.CheckNull(txtGeologySandSilt.Text, False) & "," _
-                                             & txtUnitNo.Text & ", " _
+                                             & goGarsavoSoftware.CheckNull(txtUnitNo.Text, False) & ", " _
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetStratigraphyTypeCde(cmbGeologyStratType.Text).ToString, True), _
                                              frmMain.gsDataConnectionString)
         Else
@@ -68,7 +68,7 @@ Partial Public Class frmDataEditor
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetPebbleGradingCde(cmbGeologyGrading.Text).ToString, True) & ", " _
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetPebbleContactCde(cmbGeologyContact.Text).ToString, True) & ", " _
                                              & goGarsavoSoftware.CheckNull(txtGeologySandSilt.Text, False) & "," _
-                                             & txtUnitNo.Text & ", " _
+                                             & goGarsavoSoftware.CheckNull(txtUnitNo.Text, False) & ", " _
                                              & goGarsavoSoftware.CheckNull(goGarsavoSoftware.GetStratigraphyTypeCde(cmbGeologyStratType.Text).ToString, True), _
                                              frmMain.gsDataConnectionString)
         End If
@@ -106,6 +106,7 @@ Partial Public Class frmDataEditor
     Private Sub PopulateForm_RecoveryGrid()
         guCollarCde = grdCollars.Item(0, grdCollars.CurrentRow.Index).Value
 
+        grdRecovery.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetRecovery.Fill(gdtGetRecovery, Nothing, guCollarCde, Nothing, Nothing)
 
         grdRecovery.DataSource = gdtGetRecovery
@@ -130,7 +131,7 @@ Partial Public Class frmDataEditor
         txtRecoveryRemarks.Text = lrReader.Item("remarks").ToString
         txtRecoveryTo.Text = lrReader.Item("dTo")
         cmbRecoveryUom.SelectedIndex = cmbRecoveryUom.Items.IndexOf(lrReader.Item("uomDesc"))
-        txtRQD.Text = lrReader.Item("RQD")
+        txtRQD.Text = lrReader.Item("RQD").ToString
 
         lrReader.Close()
 

@@ -85,6 +85,7 @@ Partial Public Class frmDataEditor
         guCollarCde = grdCollars.Item(0, grdCollars.CurrentRow.Index).Value
 
         'fill data table
+        grdStrat.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetStrat.Fill(gdtGetStrat, Nothing, guCollarCde, Nothing, Nothing)
         'set grid source
         grdStrat.DataSource = gdtGetStrat
@@ -223,6 +224,7 @@ Partial Public Class frmDataEditor
         guCollarCde = grdCollars.Item(0, grdCollars.CurrentRow.Index).Value
 
         'fill data table
+        grdSurvey.DataSource = Nothing   ' unbound first: Mono's grid does not follow a Clear and Fill of its bound table
         gtaGetSurvey.Fill(gdtGetSurvey, Nothing, guCollarCde, Nothing)
         'set grid source
         grdSurvey.DataSource = gdtGetSurvey

@@ -522,6 +522,11 @@ Partial Public Class frmDataEditor
 
     End Sub
 
+    Private Sub cmbCollarProject_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCollarProject.SelectedIndexChanged
+        ' The phase list follows the project chosen.
+        PopulateForm_Lookups_ProjectsPhases()
+    End Sub
+
     Private Sub PopulateForm_Lookups_ProjectsPhases()
         ' Phases are loaded only for the project currently selected. With SelectedIndex -1 nothing
         ' is queried and cmbCollarProjectPhase keeps its existing items.

@@ -33,7 +33,7 @@ Public Class frmDataEditorFilterCollars
 
     Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
 
-        If frmDataEditor.pnlDataSetInUse.Visible Then
+        If frmDataEditor.pnlDataSets.Visible = False Then
             frmDataEditorFilter.gsTableName = "Collars"
             frmDataEditorFilter.guDesurveyCde = frmDataEditor.guDesurveyCde
             frmDataEditorFilter.ShowDialog()

@@ -25,6 +25,8 @@ Public Module SqlText
         RegexOptions.IgnoreCase)
 
     Private ReadOnly NumberArg As New Regex("^[+-]?(\d+\.?\d*|\.\d+)([eE][+-]?\d+)?$")
+    ' An unquoted word, which SQL Server's EXEC takes as a character string
+    Private ReadOnly WordArg As New Regex("^[A-Za-z_][A-Za-z0-9_]*$")
     Private ReadOnly NamedArg As New Regex("^@\w+\s*=\s*(.+)$", RegexOptions.Singleline)
     Private ReadOnly OutputSuffix As New Regex("\s+OUT(PUT)?$", RegexOptions.IgnoreCase)
 
@@ -163,6 +165,8 @@ Public Module SqlText
         If NumberArg.IsMatch(a) Then Return "'" & a & "'"
         If a.Equals("True", StringComparison.OrdinalIgnoreCase) Then Return "'true'"
         If a.Equals("False", StringComparison.OrdinalIgnoreCase) Then Return "'false'"
+        If WordArg.IsMatch(a) AndAlso Not a.Equals("NULL", StringComparison.OrdinalIgnoreCase) AndAlso
+            Not a.Equals("DEFAULT", StringComparison.OrdinalIgnoreCase) Then Return "'" & a & "'"
         Return a
     End Function
 

@@ -171,9 +171,11 @@ Public Class clsDesurveyCalcs
             ' Interval length is kept positive, so From 12 and To 10 give 2, the same as From 10
             ' and To 12.
             If rZDelta < 0 Then rZDelta = rZDelta * -1
-            rYDelta = Math.Cos(Math.Abs(rVAngle)) * rZDelta
-            rXDelta = Math.Cos(Math.Abs(rVAngle)) * rYDelta
-            rYOffset = Math.Sin(Math.Abs(rVAngle)) * rYDelta
+            ' Angles are in degrees; Math.Cos and Math.Sin take radians. The horizontal length
+            ' follows from the dip, and its east and north parts from the angle to the east-west axis.
+            rYDelta = Math.Cos(Math.Abs(rDip) * Math.PI / 180) * rZDelta
+            rXDelta = Math.Cos(Math.Abs(rVAngle) * Math.PI / 180) * rYDelta
+            rYOffset = Math.Sin(Math.Abs(rVAngle) * Math.PI / 180) * rYDelta
             iQuadrant = GetQuadrant(rHAngle)
             ' XSTART/XEND
             If iQuadrant = 1 Or iQuadrant = 2 Then
@@ -195,11 +197,11 @@ Public Class clsDesurveyCalcs
 
             ' ZSTART/ZEND/ZCENTRE
             If rDip >= rDatumElevation Then
-                rZEnd = Math.Sin(Math.Abs(rDip)) * rZDelta - rZStart
+                rZEnd = rZStart - Math.Sin(Math.Abs(rDip) * Math.PI / 180) * rZDelta
             Else
-                rZEnd = Math.Sin(Math.Abs(rDip)) * rZDelta + rZStart
+                rZEnd = rZStart + Math.Sin(Math.Abs(rDip) * Math.PI / 180) * rZDelta
             End If
-            rZCente = rZEnd / 2
+            rZCente = (rZStart + rZEnd) / 2
 
             pgTableToDesurvey.Item(iXStartColumn, iRowIndex).Value = rXStart
             pgTableToDesurvey.Item(iXCentreColumn, iRowIndex).Value = rXCentre

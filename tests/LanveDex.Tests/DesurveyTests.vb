@@ -146,11 +146,13 @@ Public Class DesurveyTests
         Assert.Equal({1000.0, 2000.0, 500.0}, {CDbl(Cell(lg, "X Start", 0)), CDbl(Cell(lg, "Y Start", 0)), CDbl(Cell(lg, "Z Start", 0))})
         Assert.Equal(Cell(lg, "X End", 0), Cell(lg, "X Start", 1))
         Assert.Equal({3000.0, 4000.0, 600.0}, {CDbl(Cell(lg, "X Start", 3)), CDbl(Cell(lg, "Y Start", 3)), CDbl(Cell(lg, "Z Start", 3))})
-        ' DSV-B 0-3 by clsDesurveyCalcs' method: bearing 45 gives the angle 90 - 45 = 45, dip 60,
-        ' length 3, the angles going into Math.Cos and Math.Sin as they are
-        Assert.Equal(3000 + Math.Cos(45) * Math.Cos(45) * 3, CDbl(Cell(lg, "X End", 3)), 6)
-        Assert.Equal(4000 + Math.Sin(45) * Math.Cos(45) * 3, CDbl(Cell(lg, "Y End", 3)), 6)
-        Assert.Equal(Math.Sin(60) * 3 - 600, CDbl(Cell(lg, "Z End", 3)), 6)
+        ' DSV-B 0-3 by hand: bearing 45 and dip 60 over 3 m go 1.5 m across, half of it east and half
+        ' north (times the square root of 2), and 3 sin 60 = 2.598 m down
+        Assert.Equal(3000 + 1.5 * Math.Sqrt(0.5), CDbl(Cell(lg, "X End", 3)), 6)
+        Assert.Equal(4000 + 1.5 * Math.Sqrt(0.5), CDbl(Cell(lg, "Y End", 3)), 6)
+        Assert.Equal(600 - 3 * Math.Sqrt(3) / 2, CDbl(Cell(lg, "Z End", 3)), 6)
+        ' DSV-A is vertical: X and Y stay at the collar and Z goes down by the depth
+        Assert.Equal({1000.0, 2000.0, 490.0}, {CDbl(Cell(lg, "X End", 2)), CDbl(Cell(lg, "Y End", 2)), Math.Round(CDbl(Cell(lg, "Z End", 2)), 6)})
     End Sub
 
     <Fact>

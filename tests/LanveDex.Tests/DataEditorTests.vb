@@ -76,10 +76,6 @@ Public Class DataEditorTests
         Pump()
     End Sub
 
-    Private Function Deleted(ByVal psTable As String, ByVal psKey As String, ByVal poCde As Object) As Boolean
-        Return CBool(Scalar("SELECT deleted FROM " & psTable & " WHERE " & psKey & " = @p0", poCde))
-    End Function
-
     ' Creates a data set through the New button and returns its code
     Private Function MakeDataSet(ByVal psName As String, ByVal pbAssay As Boolean, ByVal pbGeology As Boolean) As Guid
         Dim ed = OpenEditor()
@@ -123,7 +119,7 @@ Public Class DataEditorTests
         ed.btnCollarDelete.PerformClick()
         Pump()
         Assert.Equal(-1, RowOf(ed.grdCollars, "boreholeID", lsId))
-        Assert.True(Deleted("Collars", "collarCde", luCde))
+        Assert.True(IsDeleted("Collars", "collarCde", luCde))
     End Sub
 
     <Fact>
@@ -263,8 +259,8 @@ Public Class DataEditorTests
         ed.btnAssayGradeDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdAssaysGrades, "gradeCde"))
-        Assert.True(Deleted("AssaysGrades", "gradeCde", luGrade))
-        Assert.False(Deleted("Assays", "assayCde", luAssay))
+        Assert.True(IsDeleted("AssaysGrades", "gradeCde", luGrade))
+        Assert.False(IsDeleted("Assays", "assayCde", luAssay))
         Assert.Equal(1, Values(ed.grdAssays, "assayCde").Count)
 
         ClickRow(ed.grdAssays, 0)
@@ -272,7 +268,7 @@ Public Class DataEditorTests
         ed.btnAssayDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdAssays, "assayCde"))
-        Assert.True(Deleted("Assays", "assayCde", luAssay))
+        Assert.True(IsDeleted("Assays", "assayCde", luAssay))
     End Sub
 
     <Fact>
@@ -305,7 +301,7 @@ Public Class DataEditorTests
         ed.btnCoreDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdCoreInfo, "coreCde"))
-        Assert.True(Deleted("CoreInfo", "coreCde", luCore))
+        Assert.True(IsDeleted("CoreInfo", "coreCde", luCore))
     End Sub
 
     <Fact>
@@ -338,7 +334,7 @@ Public Class DataEditorTests
         ed.btnGeologyDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdGeology, "geologyCde"))
-        Assert.True(Deleted("Geology", "geologyCde", luGeology))
+        Assert.True(IsDeleted("Geology", "geologyCde", luGeology))
     End Sub
 
     <Fact>
@@ -370,7 +366,7 @@ Public Class DataEditorTests
         ed.btnRecoveryDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdRecovery, "recoveryCde"))
-        Assert.True(Deleted("Recovery", "recoveryCde", luRecovery))
+        Assert.True(IsDeleted("Recovery", "recoveryCde", luRecovery))
     End Sub
 
     <Fact>
@@ -398,7 +394,7 @@ Public Class DataEditorTests
         ed.btnStratDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdStrat, "stratCde"))
-        Assert.True(Deleted("Stratigraphy", "stratCde", luStrat))
+        Assert.True(IsDeleted("Stratigraphy", "stratCde", luStrat))
     End Sub
 
     <Fact>
@@ -428,7 +424,7 @@ Public Class DataEditorTests
         ed.btnSurveyDelete.PerformClick()
         Pump()
         Assert.Empty(Values(ed.grdSurvey, "surveyDownholeCde"))
-        Assert.True(Deleted("SurveyDownhole", "surveyDownholeCde", luSurvey))
+        Assert.True(IsDeleted("SurveyDownhole", "surveyDownholeCde", luSurvey))
     End Sub
 #End Region
 
@@ -479,7 +475,7 @@ Public Class DataEditorTests
         ed.btnDataSetDelete.PerformClick()
         Pump()
         Assert.Equal(-1, RowOf(ed.grdDataSets, "desurveyCde", luSet.ToString))
-        Assert.True(Deleted("Desurvey", "desurveyCde", luSet))
+        Assert.True(IsDeleted("Desurvey", "desurveyCde", luSet))
     End Sub
 
     ' The filter window of a tab, acted on through poAction

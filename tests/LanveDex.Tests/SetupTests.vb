@@ -55,10 +55,6 @@ Public Class SetupTests
         poGrid.CurrentCell = poGrid(piColumn, Column(poGrid, piColumn).IndexOf(psText))
     End Sub
 
-    Private Shared Function IsDeleted(ByVal psTable As String, ByVal psColumn As String, ByVal psText As String) As Boolean
-        Return CBool(Scalar("SELECT deleted FROM " & psTable & " WHERE " & psColumn & " = @p0", psText))
-    End Function
-
     ' A small picture in a temp file, as the image buttons' file dialogs would give
     Private Shared Function WritePng(ByVal poColor As Color) As String
         Dim lsPath As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString & ".png")

@@ -74,4 +74,9 @@ Friend Module Ui
             Return loCmd.ExecuteScalar()
         End Using
     End Function
+
+    ' Whether the row of psTable whose psColumn holds poValue is marked deleted (soft delete)
+    Public Function IsDeleted(ByVal psTable As String, ByVal psColumn As String, ByVal poValue As Object) As Boolean
+        Return CBool(Scalar("SELECT deleted FROM " & psTable & " WHERE " & psColumn & " = @p0", poValue))
+    End Function
 End Module

@@ -350,9 +350,8 @@ Partial Public Class frmDataEditor
         ' a space, so " B.collarCde = '...'" gives "B". This only works with a one-letter alias.
         sAssayTable = psWhereAlias.Substring(1, 1)
         sgData = csf.GetData("SELECT COUNT(*) AS recordCount FROM Assays " & sAssayTable & " LEFT OUTER JOIN AssaysGrades Z ON Z.assayCde = " & sAssayTable & ".assayCde WHERE " & psWhereAlias, frmMain.gsDataConnectionString)
-        ' The count is of joined assay/grade rows, so it is at least the number of pivoted rows.
-        ' For example, 2 assays with 3 grades each give a count of 6 and a RowCount of 7, with
-        ' only 2 rows filled.
+        ' The count is of joined assay/grade rows, so it is at least the number of pivoted rows;
+        ' the rows left unfilled are dropped after the pivot.
         frmDataEditorDesurvey.grdAssay.RowCount = CInt(sgData.Item("recordCount") + 1)
         sgData.Close()
 
@@ -406,6 +405,8 @@ Partial Public Class frmDataEditor
                     End If
                 End If
             End While
+            ' one row per assay, besides the new-row placeholder
+            frmDataEditorDesurvey.grdAssay.RowCount = iRowPosition + 2
         End With
         sgData.Close()
         scGarsavoSoftware.Close()

@@ -31,10 +31,13 @@ Public Class DesurveyTests
         Return Scalar("SELECT collarCde FROM Collars WHERE boreholeID = @p0", psHole)
     End Function
 
+    ' An assay with two grades: prGrade of DsvAu and twice that of DsvAg
     Private Shared Sub NewAssay(ByVal puCollar As Guid, ByVal prFrom As Double, ByVal prTo As Double, ByVal prGrade As Double)
         Exec("spInsertAssays", 6, True, puCollar, prFrom, prTo, First("Reefs", "reefCde"), Metre())
-        Exec("spInsertAssaysGrades", 5, True, Scalar("SELECT assayCde FROM Assays WHERE collarCde = @p0 AND dFrom = @p1", puCollar, prFrom),
-             Scalar("SELECT mineralCde FROM Minerals WHERE mineralAbbr = @p0", "DsvAu"), prGrade, Metre())
+        For Each lsMineral As String In {"DsvAu", "DsvAg"}
+            Exec("spInsertAssaysGrades", 5, True, Scalar("SELECT assayCde FROM Assays WHERE collarCde = @p0 AND dFrom = @p1", puCollar, prFrom),
+                 Scalar("SELECT mineralCde FROM Minerals WHERE mineralAbbr = @p0", lsMineral), If(lsMineral = "DsvAu", prGrade, 2 * prGrade), Metre())
+        Next
     End Sub
 
     ' Geology whose specific gravity is the value followed through the merge
@@ -55,12 +58,13 @@ Public Class DesurveyTests
 
     ' Hole DSV-A at (1000, 2000, 500): three assays, two geology intervals, a vertical survey at 10 m,
     ' one core info, recovery and stratigraphy interval. Hole DSV-B at (3000, 4000, 600): two assays,
-    ' one geology interval, inclined surveys at 3 m and 6 m.
+    ' one geology interval, inclined surveys at 3 m and 6 m. Each assay has two grades.
     Private Shared Sub MakeHoles()
         SignIn()
         If gbHolesMade Then Return
         gbHolesMade = True
         Exec("spInsertMinerals", 3, True, "DsvAu", "Desurvey gold")
+        Exec("spInsertMinerals", 3, True, "DsvAg", "Desurvey silver")
         Exec("spInsertPersons", 6, False, "Dsv", "Geo", Scalar("SELECT personTypeCde FROM PersonTypes WHERE personTypeDesc = @p0", "Geologist"))
         Dim luA As Guid = NewCollar("DSV-A", 1000, 2000, 500)
         Dim luB As Guid = NewCollar("DSV-B", 3000, 4000, 600)
@@ -136,10 +140,12 @@ Public Class DesurveyTests
 
         Assert.Equal("This data set has not been merged and desurveyed.  Would you like to merge and desurvey the data now?", Messages(Messages.Count - 2))
         Assert.Equal("The desurvey process has been completed.  A total of 5 records have been processed.", Messages.Last)
+        ' One row per assay, holding both of its grades, and no row besides
         Assert.Equal("DSV-A 0-2, DSV-A 2-5, DSV-A 5-10, DSV-B 0-3, DSV-B 3-6", Intervals(lg))
         ' Geology of the interval holding each assay's midpoint: 1 and 3.5 in 0-4, 7.5 in 4-10
         Assert.Equal({2.7, 2.7, 2.9, 3.1, 3.1}, Enumerable.Range(0, 5).Select(Function(r) Math.Round(CDbl(Cell(lg, "Specific Gravity", r)), 3)))
         Assert.Equal({1.5, 2.5, 3.5, 4.5, 5.5}, Enumerable.Range(0, 5).Select(Function(r) CDbl(Cell(lg, "DSVAU", r))))
+        Assert.Equal({3.0, 5.0, 7.0, 9.0, 11.0}, Enumerable.Range(0, 5).Select(Function(r) CDbl(Cell(lg, "DSVAG", r))))
         Assert.Equal({45.0, 50.0}, {CDbl(Cell(lg, "Bearing", 3)), CDbl(Cell(lg, "Bearing", 4))})
 
         ' Each hole starts at its own collar and each interval where the one above ended

@@ -470,7 +470,7 @@ SELECT c.collarCde AS "collarCde", c.boreholeID AS "boreholeID", c.boreholeOrigi
        c.plannedID AS "plannedID", c.coreLocation AS "coreLocation", c.remarks AS "remarks",
        NULL::uuid AS "validationCde", NULL::text AS "validationDesc",
        c.userCde AS "userCde", us.userName AS "userDesc", c.userDtm AS "userDtm", c.deleted AS "isDeleted",
-       c.casingSizeUomCde AS "casingSizeUomCde", c.casingLengthUomCde AS "casingLengthUomCde"
+       c.casingSizeUomCde AS "casingSizeUomCde", c.casingLengthUomCde AS "casingLengthUomCde", pr.projectDesc AS "projectDesc"
 FROM Collars c
 LEFT JOIN BoreholeTypes bt     ON bt.boreholeTypeCde = c.boreholeTypeCde
 LEFT JOIN UnitsOfMeasure u     ON u.uomCde = c.uomCde
@@ -478,6 +478,7 @@ LEFT JOIN CoordinateSystems cs ON cs.coordSysCde = c.coordSysCde
 LEFT JOIN UnitsOfMeasure u2    ON u2.uomCde = c.uomCde2
 LEFT JOIN CoordinateSystems cs2 ON cs2.coordSysCde = c.coordSysCde2
 LEFT JOIN ProjectsPhases pp    ON pp.phaseCde = c.phaseCde
+LEFT JOIN Projects pr          ON pr.projectCde = pp.projectCde
 LEFT JOIN Farms f              ON f.farmCde = c.farmCde
 LEFT JOIN WorkingPlaces wp     ON wp.workingPlaceCde = c.workingPlaceCde
 LEFT JOIN Companies co         ON co.companyCde = c.surveyCompanyCde

@@ -32,6 +32,7 @@ Partial Public Class frmDataEditor
             txtCollarDatumZ.Text = dr("datumZ").ToString
             dtpCollarStart.Value = dr("startDtm")
             dtpCollarEnd.Value = dr("endDtm")
+            cmbCollarProject.SelectedIndex = Me.cmbCollarProject.Items.IndexOf(dr("projectDesc"))
             cmbCollarProjectPhase.SelectedIndex = Me.cmbCollarProjectPhase.Items.IndexOf(dr("phaseDesc"))
             cmbCollarFarm.SelectedIndex = Me.cmbCollarFarm.Items.IndexOf(dr("farmDesc"))
             cmbCollarWP.SelectedIndex = Me.cmbCollarWP.Items.IndexOf(dr("workingPlaceDesc"))

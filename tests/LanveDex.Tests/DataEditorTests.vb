@@ -103,17 +103,32 @@ Public Class DataEditorTests
         Assert.Equal(ed.cmbCollarBoreholeType.Items(0), ed.cmbCollarBoreholeType.Text)
         Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM Collars WHERE boreholeID = @p0 AND NOT deleted", lsId)))
 
-        ' Optional fields: planned ID left empty, a core location in words, a remark
+        ' Optional fields: planned ID left empty, a core location in words, a remark, the seeded
+        ' project and its phase
         ed.txtCollarCoreLocation.Text = "Core shed 2"
         ed.txtCollarRemarks.Text = "Re-surveyed"
         ed.txtCollarZCollar.Text = "1651.5"
+        ed.cmbCollarProject.SelectedIndex = ed.cmbCollarProject.Items.IndexOf("Exploration")
+        ed.cmbCollarProjectPhase.SelectedIndex = ed.cmbCollarProjectPhase.Items.IndexOf("Phase 1")
         ed.btnCollarSave.PerformClick()
         Pump()
         Assert.Equal("", ed.txtCollarBoreholeID.Text)
         Assert.Equal("Re-surveyed", Scalar("SELECT remarks FROM Collars WHERE collarCde = @p0", luCde))
+
+        ' Shown again in a reopened editor, the collar has its project and phase, and Apply keeps them
+        ed.btnCollarClose.PerformClick()
+        Pump()
+        ed = OpenEditor()
+        ed.btnCollar.PerformClick()
         ClickRow(ed.grdCollars, RowOf(ed.grdCollars, "boreholeID", lsId))
         Assert.Equal("1651.5", ed.txtCollarZCollar.Text)
         Assert.Equal("Core shed 2", ed.txtCollarCoreLocation.Text)
+        Assert.Equal({"Exploration", "Phase 1"}, {ed.cmbCollarProject.Text, ed.cmbCollarProjectPhase.Text})
+        ed.txtCollarRemarks.Text = "Capped"
+        ed.btnCollarSave.PerformClick()
+        Pump()
+        Assert.Equal("Phase 1", Scalar("SELECT p.phaseDesc FROM Collars c JOIN ProjectsPhases p ON p.phaseCde = c.phaseCde WHERE c.collarCde = @p0", luCde))
+        ClickRow(ed.grdCollars, RowOf(ed.grdCollars, "boreholeID", lsId))
 
         Answer("Yes")
         ed.btnCollarDelete.PerformClick()

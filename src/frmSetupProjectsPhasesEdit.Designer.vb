@@ -82,6 +82,7 @@ Partial Class frmSetupProjectsPhasesEdit
         '
         Me.txtPhase.BackColor = System.Drawing.Color.Orange
         Me.txtPhase.Location = New System.Drawing.Point(23, 125)
+        Me.txtPhase.MaxLength = 8
         Me.txtPhase.Name = "txtPhase"
         Me.txtPhase.Size = New System.Drawing.Size(348, 20)
         Me.txtPhase.TabIndex = 1

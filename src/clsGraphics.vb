@@ -115,6 +115,7 @@ Public Class clsGraphics
             
 
         Next
+        lpFont.Dispose()
         lpFont = New Font("Arial", 4, FontStyle.Bold)
         lpGraphics.DrawString(Me.gsXAxisTitle, lpFont, Brushes.White, _
                                 CSng((piOffset + lrXAxisEnd) / 2), _
@@ -124,6 +125,9 @@ Public Class clsGraphics
         lpGraphics.DrawString(Me.gsYAxisTitle, lpFont, Brushes.White, CSng(piOffset / 3), CSng((ppDrawOn.Height - piOffset) - (lrYAxisEnd / 2)), lpSF)
         ' gsTitle must be set before the call, since ToUpper on Nothing throws.
         lpGraphics.DrawString(Me.gsTitle.ToUpper, lpFont, Brushes.White, CSng(piOffset / 2), CSng(piOffset / 2))
+        lpFont.Dispose()
+        lpPen.Dispose()
+        lpGraphics.Dispose()
         ' The control is refreshed because the drawing changed its image, not the control surface.
         ppDrawOn.Refresh()
 
@@ -215,6 +219,8 @@ Public Class clsGraphics
 
         Next
 
+        lpFont.Dispose()
+        lpGraphics.Dispose()
         ppDrawOn.Refresh()
     End Sub
 

@@ -5,6 +5,15 @@ Partial Public Class frmDataEditor
         '*** Check mandatory fields have been completed.
         If CheckMandtoryFields_OnPanel(pnlCoreInfo) = False Then Exit Sub
 
+        '*** Check numeric fields hold numbers.
+        Dim lsFrom As String = Nothing
+        Dim lsTo As String = Nothing
+        Dim lsCoreSize As String = Nothing
+        If Not TryFormatNumber(txtCoreFrom.Text, lsFrom) OrElse Not TryFormatNumber(txtCoreTo.Text, lsTo) OrElse Not TryFormatNumber(txtCoreCoreSize.Text, lsCoreSize) Then
+            MessageBox.Show("Please enter numeric values in the numeric fields.", Text)
+            Exit Sub
+        End If
+
         '*** Add new core info.
         Dim clsGarsavoSoftware As New clsGarsavoSoftware
 
@@ -12,10 +21,10 @@ Partial Public Class frmDataEditor
         If gbCoreInfoNew = True Then
             clsGarsavoSoftware.DoDataCommand("spInsertCoreInfo '" & _
             guCollarCde.ToString & "', " & _
-            txtCoreFrom.Text & ", " & _
-            txtCoreTo.Text & ", '" & _
+            lsFrom & ", " & _
+            lsTo & ", '" & _
             clsGarsavoSoftware.GetUomCde(cmbCoreUOM.Text).ToString & "', " & _
-            txtCoreCoreSize.Text & ", " & _
+            lsCoreSize & ", " & _
             clsGarsavoSoftware.CheckNull(clsGarsavoSoftware.GetCompaniesCde(cmbCoreContractor.Text).ToString, True) & ", " & _
             clsGarsavoSoftware.CheckNull(clsGarsavoSoftware.GetRodTypeCde(cmbCoreRodType.Text).ToString, True) & ", " & _
             clsGarsavoSoftware.CheckNull(txtCoreRemarks.Text, True) & ", '" & _
@@ -25,10 +34,10 @@ Partial Public Class frmDataEditor
             clsGarsavoSoftware.DoDataCommand("spUpdateCoreInfo '" & _
             guCoreInfoCde.ToString & "', '" & _
             guCollarCde.ToString & "', " & _
-            txtCoreFrom.Text & ", " & _
-            txtCoreTo.Text & ", '" & _
+            lsFrom & ", " & _
+            lsTo & ", '" & _
             clsGarsavoSoftware.GetUomCde(cmbCoreUOM.Text).ToString & "', " & _
-            txtCoreCoreSize.Text & ", " & _
+            lsCoreSize & ", " & _
             clsGarsavoSoftware.CheckNull(clsGarsavoSoftware.GetCompaniesCde(cmbCoreContractor.Text).ToString, True) & ", " & _
             clsGarsavoSoftware.CheckNull(clsGarsavoSoftware.GetRodTypeCde(cmbCoreRodType.Text).ToString, True) & ", " & _
             clsGarsavoSoftware.CheckNull(txtCoreRemarks.Text, True) & ", '" & _

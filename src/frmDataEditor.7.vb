@@ -113,12 +113,14 @@ Partial Public Class frmDataEditor
         Dim lSqlDataReader = lGarsavoSoftware.GetData("spGetStratigraphy '" & grdStrat.Item(0, grdStrat.CurrentRow.Index).Value.ToString & "', NULL, NULL, NULL", frmMain.gsDataConnectionString)
 
         'fill form with current strat information
-        guStratCde = lSqlDataReader("stratCde")
-        txtStratFrom.Text = lSqlDataReader("dFrom")
-        txtStratTo.Text = lSqlDataReader("dTo")
-        cmbStratType.SelectedIndex = cmbStratType.Items.IndexOf(lSqlDataReader("stratDesc"))
-        cmbStratUOM.SelectedIndex = cmbStratUOM.Items.IndexOf(lSqlDataReader("uomDesc"))
-        cmbStratification.SelectedIndex = cmbStratification.Items.IndexOf(lSqlDataReader("stratificationDesc").ToString)
+        If lSqlDataReader.HasRows Then
+            guStratCde = lSqlDataReader("stratCde")
+            txtStratFrom.Text = lSqlDataReader("dFrom")
+            txtStratTo.Text = lSqlDataReader("dTo")
+            cmbStratType.SelectedIndex = cmbStratType.Items.IndexOf(lSqlDataReader("stratDesc"))
+            cmbStratUOM.SelectedIndex = cmbStratUOM.Items.IndexOf(lSqlDataReader("uomDesc"))
+            cmbStratification.SelectedIndex = cmbStratification.Items.IndexOf(lSqlDataReader("stratificationDesc").ToString)
+        End If
 
         'inform routines the user is editing an existing strat record
         gbStratNew = False
@@ -464,34 +466,37 @@ Partial Public Class frmDataEditor
 
         'setup SQL command to refill details
         Dim lSqlDataReader = lGarsavoSoftware.GetData("spGetDesurvey '" & guDesurveyCde.ToString & "'", frmMain.gsDataConnectionString)
+        Try
 
-        'set dataset name in main form
-        lblDataSetName.Text = lSqlDataReader("desurveyDesc")
+            'set dataset name in main form
+            lblDataSetName.Text = lSqlDataReader("desurveyDesc")
 
-        'HIDE REFINE RESULTS TO DATA SET PANEL
-        pnlDataSets.Visible = False
+            'HIDE REFINE RESULTS TO DATA SET PANEL
+            pnlDataSets.Visible = False
 
-        'refill the collar grid
-        PopulateForm_CollarsGrid()
-        Call ApplyFilter("Collars", gdtCollars, grdCollars)
+            'refill the collar grid
+            PopulateForm_CollarsGrid()
+            Call ApplyFilter("Collars", gdtCollars, grdCollars)
 
-        'set tab to collars
-        tabData.SelectedTab = tabCollar
+            'set tab to collars
+            tabData.SelectedTab = tabCollar
 
-        'set fields to their query position
-        NewCollar()
+            'set fields to their query position
+            NewCollar()
 
-        'depending on the data set (which tables are populated and which arent), enable and disable certain buttons within the data editor
-        btnAssay.Enabled = lSqlDataReader("useAssayTable")
-        btnCoreInfo.Enabled = lSqlDataReader("useCoreInfoTable")
-        btnGeology.Enabled = lSqlDataReader("useGeologyTable")
-        btnRecovery.Enabled = lSqlDataReader("useRecoveryTable")
-        btnStrat.Enabled = lSqlDataReader("useStratigraphyTable")
-        btnSurvey.Enabled = lSqlDataReader("useSurveyTable")
+            'depending on the data set (which tables are populated and which arent), enable and disable certain buttons within the data editor
+            btnAssay.Enabled = lSqlDataReader("useAssayTable")
+            btnCoreInfo.Enabled = lSqlDataReader("useCoreInfoTable")
+            btnGeology.Enabled = lSqlDataReader("useGeologyTable")
+            btnRecovery.Enabled = lSqlDataReader("useRecoveryTable")
+            btnStrat.Enabled = lSqlDataReader("useStratigraphyTable")
+            btnSurvey.Enabled = lSqlDataReader("useSurveyTable")
 
 
-        'close reader
-        lSqlDataReader.Close()
+        Finally
+            'close reader
+            lSqlDataReader.Close()
+        End Try
 
         'disable the collar pagination textbox
         txtCollarRange.Enabled = False

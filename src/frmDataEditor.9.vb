@@ -98,8 +98,14 @@ Partial Public Class frmDataEditor
             End If
         ElseIf Not bWithAssay Then
             ' This branch runs whenever assay is excluded, so the geology grid becomes the
-            ' starting table.
-            Call oMerge.CopyGrid(frmDataEditorDesurvey.grdGeology, frmDataEditorDesurvey.grdAssayGeology, barDesurveyCurrent)
+            ' starting table when geology is included; otherwise the chain starts empty.
+            If bWithGeology Then
+                Call oMerge.CopyGrid(frmDataEditorDesurvey.grdGeology, frmDataEditorDesurvey.grdAssayGeology, barDesurveyCurrent)
+            Else
+                frmDataEditorDesurvey.grdAssayGeology.DataSource = Nothing
+                frmDataEditorDesurvey.grdAssayGeology.Rows.Clear()
+                frmDataEditorDesurvey.grdAssayGeology.Columns.Clear()
+            End If
         Else
             ' Only assay is included here, so the assay grid is the starting table.
             Call oMerge.CopyGrid(frmDataEditorDesurvey.grdAssay, frmDataEditorDesurvey.grdAssayGeology, barDesurveyCurrent)
@@ -651,11 +657,12 @@ Partial Public Class frmDataEditor
 
     Private Sub btnAssayGradesNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAssayGradesNew.Click
 
-        ' A current row in grdAssays is required; CurrentRow is Nothing when the grid has no
-        ' selection. The key is read again on each click so the grade attaches to the assay
-        ' selected now.
-        guAssayCde = grdAssays.Item(0, grdAssays.CurrentRow.Index).Value
-        Call NewAssayGrade()
+        ' Nothing happens without a current row in grdAssays. The key is read again on each click
+        ' so the grade attaches to the assay selected now.
+        If grdAssays.CurrentRow IsNot Nothing Then
+            guAssayCde = grdAssays.Item(0, grdAssays.CurrentRow.Index).Value
+            Call NewAssayGrade()
+        End If
 
     End Sub
 

@@ -284,6 +284,7 @@ Partial Public Class frmDataEditor
 
         'reset lists
         cmbStratType.Items.Clear()
+        cmbGeologyStratType.Items.Clear()
 
         If loRec.HasRows Then
             Do
@@ -395,10 +396,11 @@ Partial Public Class frmDataEditor
         ' The commodity list shows mineralAbbr rather than a description.
         loRec = loSql.GetData("spGetMinerals NULL, NULL", frmMain.gsDataConnectionString)
 
+        'reset the Commodities list
+        cmbAssayCommodity.Items.Clear()
+
         'add items to the lists
         If loRec.HasRows Then
-            'reset the Commodities list
-            cmbAssayCommodity.Items.Clear()
             Do
 
                 cmbAssayCommodity.Items.Add(loRec.Item("mineralAbbr"))
@@ -493,11 +495,13 @@ Partial Public Class frmDataEditor
         cmbCollarCoordSys.Items.Clear()
         cmbCollarCoordSys2.Items.Clear()
 
-        ' This loop has no HasRows check before the first row is read.
-        Do
-            cmbCollarCoordSys.Items.Add(loRec("coordSysDesc"))
-            cmbCollarCoordSys2.Items.Add(loRec("coordSysDesc"))
-        Loop While loRec.Read
+        ' Rows are read only when the result has any.
+        If loRec.HasRows Then
+            Do
+                cmbCollarCoordSys.Items.Add(loRec("coordSysDesc"))
+                cmbCollarCoordSys2.Items.Add(loRec("coordSysDesc"))
+            Loop While loRec.Read
+        End If
 
         loRec.Close()
 
@@ -541,10 +545,12 @@ Partial Public Class frmDataEditor
             'reset the projectPhases list
             cmbCollarProjectPhase.Items.Clear()
 
-            ' Like the coordinate systems, this reads the first row without checking HasRows.
-            Do
-                cmbCollarProjectPhase.Items.Add(loRec("phaseDesc"))
-            Loop While loRec.Read
+            ' Like the coordinate systems, rows are read only when the result has any.
+            If loRec.HasRows Then
+                Do
+                    cmbCollarProjectPhase.Items.Add(loRec("phaseDesc"))
+                Loop While loRec.Read
+            End If
 
             loRec.Close()
         End If

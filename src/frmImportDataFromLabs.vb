@@ -43,6 +43,7 @@ Public Class frmImportDataFromLabs
                 Loop
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         Finally
             ' Runs even after a read error, so the grid still shows the rows loaded before it.
             myGrid.DataSource = dt.DefaultView
@@ -95,6 +96,7 @@ Public Class frmImportDataFromLabs
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             Me.Close()
+            Return String.Empty
         End Try
 
         cmdTemp = myConnect.CreateCommand

@@ -26,11 +26,12 @@ Public Class frmSetupMinerals
                 sqlcmd = New SqlCommand()
                 sqlcmd.Connection = sqlConnection1
                 Dim objGarsavo As New clsGarsavoSoftware
-                ' The code is looked up from the name in the text box, not from the combo
-                ' selection.
-                guMineralCde = objGarsavo.GetMineralCde(txtMineral.Text)
+                ' The code is looked up from the name of the item selected in the combo, not from
+                ' the text box.
+                guMineralCde = objGarsavo.GetMineralCde(cmbMineral.Text)
                 sqlcmd.CommandText = " spDeleteMinerals '" & guMineralCde.ToString & "', '" & frmMain.guUserCde.ToString & "'"
                 sqlcmd.ExecuteReader()
+                sqlConnection1.Close()
                 gbSaved = True
                 PrepareScreen()
             End If
@@ -69,6 +70,8 @@ Public Class frmSetupMinerals
             txtMineral.Text = reader.Item(1).ToString
             txtAbbr.Text = reader.Item(2).ToString
         End If
+        reader.Close()
+        sqlConnection1.Close()
 
         gbSaved = True
         btnNew.Enabled = gbSaved
@@ -95,6 +98,8 @@ Public Class frmSetupMinerals
         While reader.Read()
             cmbMineral.Items.Add(reader.Item(1).ToString)
         End While
+        reader.Close()
+        sqlConnection1.Close()
 
     End Sub
 
@@ -112,9 +117,9 @@ Public Class frmSetupMinerals
 
             Dim objGarsavo As New clsGarsavoSoftware
 
-            ' A cleared selection (-1) means the entry is new and is inserted. Otherwise the row
+            ' An empty code means the entry is new and is inserted. Otherwise the row
             ' is updated using the code resolved when the item was loaded.
-            If cmbMineral.SelectedIndex = -1 Then
+            If guMineralCde = Guid.Empty Then
                 sqlcmd.CommandText = " spInsertMinerals @Abbr, @Mineral, '" & frmMain.guUserCde.ToString & "' "
             Else
                 sqlcmd.CommandText = " spUpdateMinerals '" & guMineralCde.ToString & "', @Abbr, @Mineral, '" & frmMain.guUserCde.ToString & "', 0 "
@@ -122,7 +127,11 @@ Public Class frmSetupMinerals
             sqlcmd.Parameters.AddWithValue("@Abbr", txtAbbr.Text)
             sqlcmd.Parameters.AddWithValue("@Mineral", txtMineral.Text)
 
-            sqlcmd.ExecuteNonQuery()
+            Try
+                sqlcmd.ExecuteNonQuery()
+            Finally
+                sqlConnection1.Close()
+            End Try
 
             gbSaved = True
             btnNew_Click(Nothing, Nothing)
@@ -155,8 +164,14 @@ Public Class frmSetupMinerals
     Private Sub cmbCType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMineral.SelectedIndexChanged
         ' Asks about unsaved edits to the previous item before LoadFromDatabase overwrites the
         ' text boxes.
+        Dim iSelected As Integer = cmbMineral.SelectedIndex
         CheckSave()
-        LoadFromDatabase()
+        If cmbMineral.SelectedIndex <> iSelected Then
+            gbSaved = True
+            cmbMineral.SelectedIndex = iSelected
+        Else
+            LoadFromDatabase()
+        End If
     End Sub
 
     Private Sub txtCtype_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMineral.TextChanged
@@ -166,6 +181,7 @@ Public Class frmSetupMinerals
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         CheckSave()
         cmbMineral.SelectedIndex = -1
+        guMineralCde = Guid.Empty
         txtMineral.Text = ""
         txtAbbr.Text = ""
         txtMineral.Select()

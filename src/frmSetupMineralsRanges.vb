@@ -18,14 +18,15 @@ Public Class frmSetupMineralsRanges
                 ' decides which value is read here.
                 guMineralRangeCde = grdMineralsRanges(0, grdMineralsRanges.CurrentRow.Index).Value
             End If
-            Dim conGarsavo As New SqlConnection(frmMain.gsDataConnectionString)
-            conGarsavo.Open()
-            Dim cmd As New SqlCommand
-            cmd.Connection = conGarsavo
-            cmd.CommandText = " spDeleteMineralsRanges @MineralRangeCde"
-            cmd.Parameters.AddWithValue("@MineralRangeCde", guMineralRangeCde.ToString())
-            cmd.ExecuteNonQuery()
-            conGarsavo.Close()
+            Using conGarsavo As New SqlConnection(frmMain.gsDataConnectionString)
+                conGarsavo.Open()
+                Dim cmd As New SqlCommand
+                cmd.Connection = conGarsavo
+                cmd.CommandText = " spDeleteMineralsRanges @MineralRangeCde"
+                cmd.Parameters.AddWithValue("@MineralRangeCde", guMineralRangeCde.ToString())
+                cmd.ExecuteNonQuery()
+                conGarsavo.Close()
+            End Using
             LoadExistingRecords()
         End If
     End Sub

@@ -19,14 +19,15 @@ Public Class frmSetupPersonTypes
                 Dim sqlCmd As New SqlClient.SqlCommand
                 sqlCmd.Connection = dbConn
                 Dim objGarsavo As New clsGarsavoSoftware
-                guPTypeCde = objGarsavo.GetPersonTypeCde(txtType.Text)
+                guPTypeCde = objGarsavo.GetPersonTypeCde(cmbType.Text)
                 ' The trailing 1 separates this delete call from the update in Save, which passes
                 ' 0.
                 sqlCmd.CommandText = " spUpdatePersonTypes @PersonTypeCde, @PersonTypeDesc, @UserCde, 1 "
                 sqlCmd.Parameters.AddWithValue("@PersonTypeCde", guPTypeCde.ToString)
                 sqlCmd.Parameters.AddWithValue("@PersonTypeDesc", txtType.Text)
                 sqlCmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
-                sqlCmd.ExecuteReader()
+                sqlCmd.ExecuteNonQuery()
+                dbConn.Close()
                 gbSaved = True
                 PrepareScreen()
             End If
@@ -59,7 +60,9 @@ Public Class frmSetupPersonTypes
             End If
             ' Setting the text fires TextChanged, which calls ChangeMade and marks the form
             ' unsaved, so gbSaved must be reset after this line, not before.
-            txtType.Text = CStr(objRdr("personTypeDesc"))
+            If objRdr.HasRows Then txtType.Text = CStr(objRdr("personTypeDesc"))
+            objRdr.Close()
+            dbConn.Close()
             gbSaved = True
             btnNew.Enabled = gbSaved
             btnSave.Enabled = Not gbSaved
@@ -82,6 +85,8 @@ Public Class frmSetupPersonTypes
         Do While objRdr.Read()
             cmbType.Items.Add(objRdr(1).ToString())
         Loop
+        objRdr.Close()
+        dbConn.Close()
     End Sub
 
     Private Sub Save()
@@ -91,9 +96,9 @@ Public Class frmSetupPersonTypes
             Dim sqlCmd As New SqlClient.SqlCommand
             sqlCmd.Connection = dbConn
             Dim objGarsavo As New clsGarsavoSoftware
-            ' No selection means the text is a new type and is inserted; otherwise the code
+            ' No loaded code means the text is a new type and is inserted; otherwise the code
             ' captured when the type was loaded identifies the row to rename.
-            If cmbType.SelectedIndex = -1 Then
+            If guPTypeCde = Guid.Empty Then
                 sqlCmd.CommandText = " spInsertPersonTypes @PersonTypeDesc, @UserCde "
                 sqlCmd.Parameters.AddWithValue("@PersonTypeDesc", txtType.Text)
                 sqlCmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
@@ -104,6 +109,7 @@ Public Class frmSetupPersonTypes
                 sqlCmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
             End If
             sqlCmd.ExecuteNonQuery()
+            dbConn.Close()
             gbSaved = True
             btnNew_Click(Nothing, Nothing)
         End If
@@ -132,8 +138,14 @@ Public Class frmSetupPersonTypes
 
     Private Sub cmbType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
         ' Pending edits are offered for saving before LoadFromDatabase overwrites the text box.
+        Dim iIndex As Integer = cmbType.SelectedIndex
         CheckSave()
-        LoadFromDatabase()
+        If cmbType.SelectedIndex <> iIndex Then
+            gbSaved = True
+            cmbType.SelectedIndex = iIndex
+        Else
+            LoadFromDatabase()
+        End If
     End Sub
 
     Private Sub txtType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtType.TextChanged
@@ -142,6 +154,7 @@ Public Class frmSetupPersonTypes
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         CheckSave()
+        guPTypeCde = Guid.Empty
         ' Clearing the selection fires SelectedIndexChanged; LoadFromDatabase then does nothing
         ' because a DropDownList with no selection has empty Text.
         cmbType.SelectedIndex = -1

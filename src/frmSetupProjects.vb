@@ -1,12 +1,12 @@
 ''' <summary>
-''' Edits the project list. A cmbProject.SelectedIndex of -1 means a new project; any other index
-''' means the loaded project is being renamed.
+''' Edits the project list. An empty guProjectCde means a new project; any other code means the
+''' loaded project is being renamed.
 ''' </summary>
 Public Class frmSetupProjects
     'Variables
     Dim gbSaved As Boolean = True
     ''' <summary>
-    ''' Code of the project last loaded or deleted. Save passes it when updating.
+    ''' Code of the project last loaded or deleted, empty after New. Save passes it when updating.
     ''' </summary>
     Dim guProjectCde As Guid
 
@@ -39,6 +39,8 @@ Public Class frmSetupProjects
                 dbcCommand.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString())
 
                 dbrReader = dbcCommand.ExecuteReader()
+                dbrReader.Close()
+                dbcConnection.Close()
                 ' Cleared before PrepareScreen so that its CheckSave does not offer to save the
                 ' project just deleted.
                 gbSaved = True
@@ -73,6 +75,8 @@ Public Class frmSetupProjects
             dbrReader.Read()
             txtProject.Text = dbrReader.Item(1).ToString()
         End If
+        dbrReader.Close()
+        dbcConnection.Close()
         ' Setting txtProject.Text above raises TextChanged, which marks the form unsaved, so a
         ' fresh load has to clear that flag again.
         gbSaved = True
@@ -98,6 +102,8 @@ Public Class frmSetupProjects
         While dbrReader.Read()
             cmbProject.Items.Add(dbrReader.Item(1).ToString())
         End While
+        dbrReader.Close()
+        dbcConnection.Close()
 
     End Sub
 
@@ -112,7 +118,7 @@ Public Class frmSetupProjects
             dbcCommand.Connection = dbcConnection
 
             Dim clsSoftware As New clsGarsavoSoftware
-            If cmbProject.SelectedIndex = -1 Then
+            If guProjectCde = Guid.Empty Then
                 dbcCommand.CommandText = " spInsertProjects @Project, @UserCde "
                 dbcCommand.Parameters.AddWithValue("@Project", txtProject.Text)
                 dbcCommand.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString())
@@ -123,6 +129,7 @@ Public Class frmSetupProjects
                 dbcCommand.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString())
             End If
             dbcCommand.ExecuteNonQuery()
+            dbcConnection.Close()
             ' Must be set before btnNew_Click, whose CheckSave would otherwise prompt again and
             ' re-enter Save.
             gbSaved = True
@@ -176,7 +183,13 @@ Public Class frmSetupProjects
         CheckSave()
 
         cmbProject.SelectedIndex = -1
+        guProjectCde = Guid.Empty
         txtProject.Text = ""
+        ' Clearing the name raises TextChanged, so the blank form is marked saved again.
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = (Not cmbProject.Text = "")
 
         txtProject.Select()
     End Sub

@@ -24,6 +24,8 @@ Public Class frmSetupProjectsPhases
         Do While (reader.Read())
             cmbProject.Items.Add(reader(1).ToString)
         Loop
+        reader.Close()
+        cnn.Close()
     End Sub
 
     ''' <summary>

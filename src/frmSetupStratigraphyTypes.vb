@@ -41,20 +41,29 @@ Public Class frmSetupStratigraphyTypes
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If MessageBox.Show("Are you sure you want to delete the selected item?", Me.Text, MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+            If grdStratTypes.CurrentRow Is Nothing Then
+                MessageBox.Show("There are no Stratigraphy Types to delete.", Me.Text)
+                Return
+            End If
             Dim myConnection As New SqlClient.SqlConnection(frmMain.gsDataConnectionString)
-            myConnection.Open()
-            Dim myCommand As New SqlClient.SqlCommand
-            myCommand.Connection = myConnection
-            myCommand.CommandText = "EXEC spUpdateStratigraphyTypes @stratTypeCde, @stratNo, @stratDesc, @userCde, 1"
-            ' Columns 0, 1 and 2 are stratTypeCde (hidden), stratNo and stratDesc in the
-            ' designer's column order, so reordering the grid columns changes which values are
-            ' sent here.
-            myCommand.Parameters.AddWithValue("@stratTypeCde", grdStratTypes(0, grdStratTypes.CurrentRow.Index).Value.ToString)
-            myCommand.Parameters.AddWithValue("@stratNo", grdStratTypes(1, grdStratTypes.CurrentRow.Index).Value.ToString)
-            myCommand.Parameters.AddWithValue("@stratDesc", grdStratTypes(2, grdStratTypes.CurrentRow.Index).Value.ToString)
-            myCommand.Parameters.AddWithValue("@userCde", frmMain.guUserCde.ToString.ToString)
-            myCommand.ExecuteNonQuery()
-            myConnection.Close()
+            Try
+                myConnection.Open()
+                Dim myCommand As New SqlClient.SqlCommand
+                myCommand.Connection = myConnection
+                myCommand.CommandText = "EXEC spUpdateStratigraphyTypes @stratTypeCde, @stratNo, @stratDesc, @userCde, 1"
+                ' Columns 0, 1 and 2 are stratTypeCde (hidden), stratNo and stratDesc in the
+                ' designer's column order, so reordering the grid columns changes which values are
+                ' sent here.
+                myCommand.Parameters.AddWithValue("@stratTypeCde", grdStratTypes(0, grdStratTypes.CurrentRow.Index).Value.ToString)
+                myCommand.Parameters.AddWithValue("@stratNo", grdStratTypes(1, grdStratTypes.CurrentRow.Index).Value.ToString)
+                myCommand.Parameters.AddWithValue("@stratDesc", grdStratTypes(2, grdStratTypes.CurrentRow.Index).Value.ToString)
+                myCommand.Parameters.AddWithValue("@userCde", frmMain.guUserCde.ToString.ToString)
+                myCommand.ExecuteNonQuery()
+            Catch ex As SqlException
+                MessageBox.Show(ex.Message, Me.Text)
+            Finally
+                myConnection.Close()
+            End Try
             LoadExistingRecords()
         End If
     End Sub

@@ -99,9 +99,10 @@ Public Class frmSetupStratigraphyTypesEdit
     End Sub
 
     Private Sub btnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
-        ' The result is not checked. On Cancel the dialog keeps its previous Color, and that
-        ' value is written back.
-        Me.cdColor.ShowDialog()
+        ' On Cancel the current color stays.
+        If Me.cdColor.ShowDialog() <> DialogResult.OK Then
+            Return
+        End If
         ' ToArgb is a signed Int32, e.g. opaque red gives -65536. LoadFromDatabase parses this
         ' text back with CInt.
         Me.txtPColor.Text = Me.cdColor.Color.ToArgb().ToString()
@@ -151,6 +152,8 @@ Public Class frmSetupStratigraphyTypesEdit
                 picPImage.ImageLocation = sTempFile
             End If
         End If
+        sdr.Close()
+        sqlConnection1.Close()
     End Sub
 
     Private Sub btnImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImage.Click

@@ -5,7 +5,7 @@ Public Class frmSetupUnitsOfMeasures
     ' local variables
     Dim gbSaved As Boolean = True               ' flag if saved
     ''' <summary>
-    ''' This holds the key of the unit last loaded or looked up. Delete overwrites it.
+    ''' This holds the key of the unit last loaded or looked up, or an empty key after New. Delete overwrites it.
     ''' </summary>
     Dim guUomCde As System.Guid
 
@@ -54,12 +54,13 @@ Public Class frmSetupUnitsOfMeasures
                 SQLCommand.Connection = SQLConnection
 
                 clsGarsavoSoftware = New clsGarsavoSoftware
-                ' The key is looked up from the name now in the text box, not taken from the one
-                ' held since the last load.
-                guUomCde = clsGarsavoSoftware.GetUomCde(txtUom.Text)
+                ' The key is looked up from the unit selected in the list, not from the name now
+                ' in the text box.
+                guUomCde = clsGarsavoSoftware.GetUomCde(cmbUom.Text)
 
                 SQLCommand.CommandText = " spDeleteUnitsOfMeasure '" & guUomCde.ToString & "' "
                 SQLCommand.ExecuteReader()
+                SQLConnection.Close()
 
                 ' change made
                 gbSaved = True          ' set saved flag
@@ -139,6 +140,7 @@ Public Class frmSetupUnitsOfMeasures
             ' This key is used by the update in Save.
             guUomCde = SQLDataReader(0)
         End If
+        SQLConnection.Close()
 
         ' change made
         gbSaved = True                          ' mark as saved
@@ -198,6 +200,8 @@ Public Class frmSetupUnitsOfMeasures
         Do While SQLDataReader.Read = True
             cmbUom.Items.Add(SQLDataReader(1).ToString)
         Loop
+        SQLDataReader.Close()
+        SQLConnection.Close()
 
     End Sub
 
@@ -232,9 +236,9 @@ Public Class frmSetupUnitsOfMeasures
             clsGarsavoSoftware = New clsGarsavoSoftware
             guUomTCde = clsGarsavoSoftware.GetUomTypeCde(cmbUomT.Text)
 
-            ' No selection in the unit list means no existing unit is loaded, so insert; otherwise
+            ' An empty key means no existing unit is loaded, so insert; otherwise
             ' update the row keyed by guUomCde from the last load.
-            If cmbUom.SelectedIndex = -1 Then
+            If guUomCde = System.Guid.Empty Then
                 ' this is a new unit of measure, so insert it
                 SQLCommand.CommandText = " spInsertUnitsOfMeasure @UomDesc, '" & guUomTCde.ToString & "', '" & frmMain.guUserCde.ToString & "' "
             Else
@@ -248,6 +252,7 @@ Public Class frmSetupUnitsOfMeasures
             ' gbSaved is set True before btnNew_Click is called below, so its CheckSave neither
             ' prompts again nor re-enters Save.
             SQLCommand.ExecuteNonQuery()
+            SQLConnection.Close()
 
             ' change made
             gbSaved = True          ' set saved flag
@@ -395,6 +400,13 @@ Public Class frmSetupUnitsOfMeasures
 
         ' blank text box
         txtUom.Text = ""
+
+        ' no unit loaded, nothing to save
+        guUomCde = System.Guid.Empty
+        gbSaved = True                          ' mark as saved
+        btnNew.Enabled = gbSaved                ' enable new button
+        btnSave.Enabled = Not gbSaved           ' enable save button
+        btnDelete.Enabled = Not cmbUomT.Text = ""
         ' Focus goes to the name box so a new unit can be typed straight away.
         txtUom.Select()
 

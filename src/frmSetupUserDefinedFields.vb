@@ -49,6 +49,7 @@ Public Class frmSetupUserDefinedFields
 
         End If
         dr.Close()
+        cn.Close()
 
         ' This reset must follow the text assignments above. Setting each text box fires
         ' TextChanged, which marks the form changed and would block closing.
@@ -84,6 +85,7 @@ Public Class frmSetupUserDefinedFields
         cmd.Parameters.AddWithValue("@Field10", txtField10.Text)
 
         cmd.ExecuteNonQuery()
+        cn.Close()
 
     End Sub
     Private Sub frmSetupCompanies_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

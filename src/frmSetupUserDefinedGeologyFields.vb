@@ -75,6 +75,7 @@ Public Class frmSetupUserDefinedGeologyFields
         End If
 
         objRead.Close()
+        con.Close()
 
     End Sub
 
@@ -117,6 +118,7 @@ Public Class frmSetupUserDefinedGeologyFields
             End If
 
             cmd.ExecuteNonQuery()
+            con.Close()
 
         End If
 
@@ -190,6 +192,7 @@ Public Class frmSetupUserDefinedGeologyFields
             cmd.Parameters.AddWithValue("@Name", CurrentCo)
 
             cmd.ExecuteNonQuery()
+            con.Close()
 
             ' Keeps Save disabled when the reload clears the text box.
             EditOrAdd = "DELETED"
@@ -226,12 +229,14 @@ Public Class frmSetupUserDefinedGeologyFields
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Dropping the edit is done by reloading, which also restores the browse-state buttons.
+        EditOrAdd = "CANCELLED"
         LoadFromDatabase()
     End Sub
 
     Private Sub grdFields_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdFields.CellClick
 
         Dim i As Integer = 0
+        If grdFields.CurrentRow Is Nothing Then Exit Sub
         i = grdFields.CurrentRow.Index
         If grdFields.Rows.Count > 0 And i >= 0 Then
             txtCo.Text = grdFields.Item(1, i).Value.ToString()
@@ -269,6 +274,7 @@ Public Class frmSetupUserDefinedGeologyFields
         cmbGeologyField.Items.Add(GetDefaultValue(objRead.Item(15).ToString, 5))
         ' Close object
         objRead.Close()
+        con.Close()
 
         ' set combobox to first value and load from database
         cmbGeologyField.SelectedIndex = 0

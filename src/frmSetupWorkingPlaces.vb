@@ -42,12 +42,13 @@ Public Class frmSetupWorkingPlaces
                 mySQLCommand = New SqlCommand
                 mySQLCommand.Connection = mySQLConnection
                 oGarsavo = New clsGarsavoSoftware
-                ' The record to delete is looked up from the name in the text box, not from the
-                ' list selection.
-                guWPCde = oGarsavo.GetWorkingPlaceCde(txtWP.Text)
+                ' The record to delete is looked up from the list selection, not from the name in
+                ' the text box.
+                guWPCde = oGarsavo.GetWorkingPlaceCde(cmbWP.Text)
                 mySQLCommand.CommandText = " spDeleteWorkingPlaces '" & guWPCde.ToString & "' "
 
-                mySQLCommand.ExecuteReader()
+                mySQLCommand.ExecuteNonQuery()
+                mySQLConnection.Close()
                 ' Set before PrepareScreen so the CheckSave inside btnNew_Click does not offer to
                 ' save the record just deleted.
                 gbSaved = True
@@ -119,6 +120,8 @@ Public Class frmSetupWorkingPlaces
             cmbLine.SelectedIndex = -1
             cmbPanel.SelectedIndex = -1
         End If
+        myReaderStk.Close()
+        mySQLConnection.Close()
 
         ' Setting the fields above fires ChangeMade, so the saved state is restored only after all
         ' of them are filled.
@@ -196,6 +199,8 @@ Public Class frmSetupWorkingPlaces
         Do While myReader.Read = True
             cmbPanel.Items.Add(myReader(1).ToString)
         Loop
+        myReader.Close()
+        mySQLConnection.Close()
 
     End Sub
 
@@ -260,8 +265,8 @@ Public Class frmSetupWorkingPlaces
             mySQLCommand.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
             mySQLCommand.Parameters.AddWithValue("@OtherAlias", TextOrNull(txtOtherAlias.Text))
 
-            ' No list entry selected means a new record; btnNew_Click clears the selection.
-            If cmbWP.SelectedIndex = -1 Then
+            ' No loaded record code means a new record; btnNew_Click clears the code.
+            If guWPCde = System.Guid.Empty Then
                 mySQLCommand.CommandText = " spInsertWorkingPlaces @WorkingPlace, @Other, " & _
                     "@ShaftCde, @LevelCde, @DirectionCde, @LineCde, @PanelCde, @UserCde, @OtherAlias "
             Else
@@ -273,6 +278,7 @@ Public Class frmSetupWorkingPlaces
             End If
 
             mySQLCommand.ExecuteNonQuery()
+            mySQLConnection.Close()
             ' Set before btnNew_Click so its CheckSave does not prompt again.
             gbSaved = True
             btnNew_Click(Nothing, Nothing)
@@ -316,7 +322,9 @@ Public Class frmSetupWorkingPlaces
     'Purpose : To check for save and then to load values from database
     Private Sub cmbwp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbWP.SelectedIndexChanged
         ' Unsaved edits are offered for saving before LoadFromDatabase overwrites the fields.
+        Dim iSelected As Integer = cmbWP.SelectedIndex
         CheckSave()
+        cmbWP.SelectedIndex = iSelected
         LoadFromDatabase()
     End Sub
 
@@ -339,6 +347,11 @@ Public Class frmSetupWorkingPlaces
         txtWP.Text = ""
         txtOther.Text = ""
         txtOtherAlias.Text = ""
+        guWPCde = System.Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = cmbWP.Text <> ""
         txtWP.Select()
     End Sub
 

@@ -10,60 +10,68 @@ Public Class frmUserLogin
 
     Private Function DoUserLogin() As Boolean
         'Check the user's credentials
-        Dim loConn As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)    'Use the current data connection string
-        loConn.Open()   'Open the connection to the data
+        Try
+            Using loConn As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)    'Use the current data connection string
+                loConn.Open()   'Open the connection to the data
 
-        Dim loCmd As SqlCommand = New SqlCommand
-        loCmd.Connection = loConn
+                Dim loCmd As SqlCommand = New SqlCommand
+                loCmd.Connection = loConn
 
-        Dim loGarsavoSoftware As New clsGarsavoSoftware
-        Dim lsPassword As String
+                Dim loGarsavoSoftware As New clsGarsavoSoftware
+                Dim lsPassword As String
 
-        ' Only the encrypted form is sent as @Password; the typed text is never passed to the
-        ' database.
-        lsPassword = loGarsavoSoftware.EncryptString(txtPassword.Text)
+                ' Only the encrypted form is sent as @Password; the typed text is never passed to the
+                ' database.
+                lsPassword = loGarsavoSoftware.EncryptString(txtPassword.Text)
 
-        loCmd.CommandText = " EXEC spUserLogin @UserName, @Password "
-        loCmd.Parameters.AddWithValue("@UserName", cmbUsers.Text)
-        loCmd.Parameters.AddWithValue("@Password", lsPassword)
-        Dim loReader As SqlDataReader = loCmd.ExecuteReader
-        ' FormClosing reads gbLogin, so it must be set here, before the Me.Close below runs.
-        gbLogin = loReader.HasRows()
+                loCmd.CommandText = " EXEC spUserLogin @UserName, @Password "
+                loCmd.Parameters.AddWithValue("@UserName", cmbUsers.Text)
+                loCmd.Parameters.AddWithValue("@Password", lsPassword)
+                Using loReader As SqlDataReader = loCmd.ExecuteReader
+                    ' FormClosing reads gbLogin, so it must be set here, before the Me.Close below runs.
+                    gbLogin = loReader.HasRows()
 
-        If gbLogin = False Then
-            MessageBox.Show("Invalid username or password.  Please try again, or contact your system administrator for assistance.", Me.Text)
-            txtPassword.Text = ""
-        Else
-            loReader.Read()
-            If gbAuthorisation = False Then
-                ' Only the first returned row is used: column 0 is the user code and column 1 the
-                ' display name.
-                frmMain.stsUsername.Text = loReader(1).ToString & " logged in"
-                frmMain.stsServer.Text = cmbServer.Text
-                frmMain.guUserCde = loReader(0)
-                frmMain.gsUserName = loReader(1).ToString
-            Else
-                frmMain.guAuthorisingUserCde = loReader(0)
-            End If
-            ' Closing here raises FormClosing while gbLogin is still True, so the main window is
-            ' shown and gbAuthorised is set by mode before this function returns.
-            Me.Close()
-        End If
+                    If gbLogin = False Then
+                        MessageBox.Show("Invalid username or password.  Please try again, or contact your system administrator for assistance.", Me.Text)
+                        txtPassword.Text = ""
+                    Else
+                        loReader.Read()
+                        If gbAuthorisation = False Then
+                            ' Only the first returned row is used: column 0 is the user code and column 1 the
+                            ' display name.
+                            frmMain.stsUsername.Text = loReader(1).ToString & " logged in"
+                            frmMain.stsServer.Text = cmbServer.Text
+                            frmMain.guUserCde = loReader(0)
+                            frmMain.gsUserName = loReader(1).ToString
+                        Else
+                            frmMain.guAuthorisingUserCde = loReader(0)
+                        End If
+                        ' Closing here raises FormClosing while gbLogin is still True, so the main window is
+                        ' shown and gbAuthorised is set by mode before this function returns.
+                        Me.Close()
+                    End If
+                End Using
+            End Using
+        Catch ex As Exception
+            MessageBox.Show("An error occurred while trying to log in.  The error was: " & ex.Message, Me.Text)
+        End Try
     End Function
 
     Private Sub PopulateUserNameLookup()
-        Dim loConn As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)
-        loConn.Open()   'Open the connection to the data
+        Using loConn As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)
+            loConn.Open()   'Open the connection to the data
 
-        Dim loCmd As SqlCommand = New SqlCommand
-        loCmd.Connection = loConn
-        loCmd.CommandText = " spGetUsers NULL, NULL "
-        Dim loReader As SqlDataReader = loCmd.ExecuteReader
-        ' Cleared first so choosing another server replaces the list instead of appending to it.
-        cmbUsers.Items.Clear()
-        While loReader.Read()
-            cmbUsers.Items.Add(loReader(1).ToString)
-        End While
+            Dim loCmd As SqlCommand = New SqlCommand
+            loCmd.Connection = loConn
+            loCmd.CommandText = " spGetUsers NULL, NULL "
+            Using loReader As SqlDataReader = loCmd.ExecuteReader
+                ' Cleared first so choosing another server replaces the list instead of appending to it.
+                cmbUsers.Items.Clear()
+                While loReader.Read()
+                    cmbUsers.Items.Add(loReader(1).ToString)
+                End While
+            End Using
+        End Using
     End Sub
 
     Private Sub PopulateDatabaseAndServerLookup()

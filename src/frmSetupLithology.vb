@@ -22,11 +22,12 @@ Public Class frmSetupLithology
                 adoCmd.Connection = adoConn
 
                 Dim msSoft As New clsGarsavoSoftware
-                guLithologyCde = msSoft.GetLithologyCde(txtLithology.Text)
+                guLithologyCde = msSoft.GetLithologyCde(cmbLithology.Text)
 
 
                 adoCmd.CommandText = " spDeleteLithology '" & guLithologyCde.ToString & "' "
-                adoCmd.ExecuteReader()
+                adoCmd.ExecuteNonQuery()
+                adoConn.Close()
                 ' This is set before PrepareScreen so the reset through btnNew_Click does not ask
                 ' to save the deleted item.
                 gbSaved = True
@@ -100,6 +101,8 @@ Public Class frmSetupLithology
             End If
 
         End If
+        adoRst.Close()
+        adoConn.Close()
 
 
         gbSaved = True
@@ -130,6 +133,8 @@ Public Class frmSetupLithology
             ' The second column holds the lithology name.
             cmbLithology.Items.Add(adoRst.Item(1).ToString)
         Loop
+        adoRst.Close()
+        adoConn.Close()
 
     End Sub
 
@@ -142,9 +147,9 @@ Public Class frmSetupLithology
 
             Dim msSoft As New clsGarsavoSoftware
 
-            ' An index of -1 means btnNew_Click cleared the selection, so this is a new row.
+            ' An empty code means btnNew_Click cleared it, so this is a new row.
             ' Otherwise the row loaded into guLithologyCde is updated.
-            If cmbLithology.SelectedIndex = -1 Then
+            If guLithologyCde = Guid.Empty Then
                 'Means it is an insert
 
                 adoCmd.CommandText = " EXEC spInsertLithology @lithologyDesc, @profileColor, " & _
@@ -161,6 +166,7 @@ Public Class frmSetupLithology
                 adoCmd.Parameters.AddWithValue("@profileColor", txtPColor.Text.Trim())
             End If
             adoCmd.ExecuteNonQuery()
+            adoConn.Close()
             gbSaved = True
             ' The code is looked up again by name so the image update reaches the row just
             ' inserted or renamed.
@@ -206,8 +212,11 @@ Public Class frmSetupLithology
 
     Private Sub cmbLithology_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbLithology.SelectedIndexChanged
         ' guLithologyCde still holds the previous item here, so any save offered applies to the
-        ' edits made before the selection changed.
+        ' edits made before the selection changed. A save clears the selection, so the chosen
+        ' item is selected again.
+        Dim iSelected As Integer = cmbLithology.SelectedIndex
         CheckSave()
+        cmbLithology.SelectedIndex = iSelected
         If cmbLithology.Text <> "" Then
             LoadFromDatabase()
         End If
@@ -227,6 +236,11 @@ Public Class frmSetupLithology
         txtPColor.Text = CStr(0)
         txtPColor.BackColor = Color.Orange
         picPImage.ImageLocation = CStr(0)
+        guLithologyCde = Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = Not (cmbLithology.Text = "")
         txtLithology.Select()
     End Sub
 
@@ -244,7 +258,8 @@ Public Class frmSetupLithology
     End Sub
 
     Private Sub btnColor_Click(sender As Object, e As EventArgs) Handles btnColor.Click
-        cdColor.ShowDialog()
+        ' On Cancel the current colour stays.
+        If cdColor.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtPColor.Text = CStr(cdColor.Color.ToArgb)
         txtPColor.BackColor = cdColor.Color
         ChangeMade()

@@ -184,6 +184,11 @@ Public Class frmSetupMinerals
         guMineralCde = Guid.Empty
         txtMineral.Text = ""
         txtAbbr.Text = ""
+        ' Clearing the name runs ChangeMade, so the blank form is marked saved again.
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = (cmbMineral.Text <> "")
         txtMineral.Select()
     End Sub
 

@@ -27,12 +27,13 @@ Public Class frmSetupPanels
 
                 Dim clsGarsavoSoftware As New clsGarsavoSoftware
 
-                'get the key first
-                guPanelCde = clsGarsavoSoftware.GetPanelCde(txtPanel.Text)
+                'get the key of the entry selected in the list first
+                guPanelCde = clsGarsavoSoftware.GetPanelCde(cmbPanel.Text)
 
                 oDatabaseCommand.CommandText = " spDeletePanels '" & _
                     guPanelCde.ToString() & "' "
-                oDatabaseCommand.ExecuteReader()
+                oDatabaseCommand.ExecuteNonQuery()
+                oDatabaseConnection.Close()
 
                 gbSaved = True
 
@@ -77,6 +78,8 @@ Public Class frmSetupPanels
             oReader.Read()
             txtPanel.Text = oReader.Item("panelDesc").ToString()
         End If
+        oReader.Close()
+        oDatabaseConnection.Close()
 
         gbSaved = True
         btnNew.Enabled = gbSaved
@@ -107,6 +110,8 @@ Public Class frmSetupPanels
             ' Column 1 holds the description shown in the list.
             cmbPanel.Items.Add(oReader.Item(1).ToString())
         Loop
+        oReader.Close()
+        oDatabaseConnection.Close()
 
     End Sub
 
@@ -123,9 +128,9 @@ Public Class frmSetupPanels
             Dim clsGarsavoSoftware As New clsGarsavoSoftware
 
 
-            ' No list selection means a new entry, so it is inserted. Otherwise the entry
+            ' No loaded key means a new entry, so it is inserted. Otherwise the entry
             ' identified by guPanelCde is updated.
-            If cmbPanel.SelectedIndex = -1 Then
+            If guPanelCde = System.Guid.Empty Then
 
                 oDatabaseCommand.CommandText = " spInsertPanels @panelDesc, '" & _
                 frmMain.guUserCde.ToString() & _
@@ -145,6 +150,7 @@ Public Class frmSetupPanels
             ' is set.
             oDatabaseCommand.Parameters.AddWithValue("@panelDesc", txtPanel.Text)
             oDatabaseCommand.ExecuteNonQuery()
+            oDatabaseConnection.Close()
 
             gbSaved = True
             ' gbSaved is set first so the reset below does not ask to save again.
@@ -190,8 +196,11 @@ Public Class frmSetupPanels
     Private Sub cmbPanel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPanel.SelectedIndexChanged
 
         ' Pending edits are offered for saving before the text box is overwritten. At this point
-        ' guPanelCde still holds the key of the entry that was showing before.
+        ' guPanelCde still holds the key of the entry that was showing before. A save clears the
+        ' selection, so the chosen entry is selected again.
+        Dim iSelected As Integer = cmbPanel.SelectedIndex
         Call CheckSave()
+        cmbPanel.SelectedIndex = iSelected
         Call LoadFromDatabase()
 
     End Sub
@@ -208,6 +217,11 @@ Public Class frmSetupPanels
 
         cmbPanel.SelectedIndex = -1
         Me.txtPanel.Text = ""
+        guPanelCde = System.Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = (cmbPanel.Text <> "")
         Me.txtPanel.Select()
 
     End Sub

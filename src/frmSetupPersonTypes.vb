@@ -158,9 +158,12 @@ Public Class frmSetupPersonTypes
         ' Clearing the selection fires SelectedIndexChanged; LoadFromDatabase then does nothing
         ' because a DropDownList with no selection has empty Text.
         cmbType.SelectedIndex = -1
-        ' This also fires ChangeMade, so after New the form counts as unsaved until a type is
-        ' loaded or saved.
+        ' This also fires ChangeMade, so the blank form is marked saved again below.
         txtType.Text = ""
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = (cmbType.Text <> "")
         txtType.Select()
     End Sub
 

@@ -43,9 +43,8 @@ Public Class frmSetupPersons
                     oSystemUserCde = DBNull.Value
                 End If
 
-                ' The person code is looked up again from the names in the text boxes, not taken
-                ' from the selected list item.
-                guPersonCde = oMtSoft.GetPersonCde(txtSurname.Text, txtFirstName.Text)
+                ' The person code is the one captured when the selected list item was loaded, not
+                ' looked up again from the names in the text boxes.
 
                 ' Deletion is sent through spUpdatePersons with a trailing 1. Save calls the same
                 ' procedure with 0.
@@ -58,7 +57,8 @@ Public Class frmSetupPersons
                 oCmd.Parameters.AddWithValue("@systemUserCde", oSystemUserCde)
                 oCmd.Parameters.AddWithValue("@userCde", frmMain.guUserCde)
 
-                oCmd.ExecuteReader()
+                oCmd.ExecuteNonQuery()
+                oCon.Close()
 
                 ' gbSaved is set first so that the btnNew_Click reached through PrepareScreen does
                 ' not offer to save the deleted record.
@@ -119,6 +119,8 @@ Public Class frmSetupPersons
                 cmbCompany.SelectedIndex = cmbCompany.Items.IndexOf(oRS("companyDesc"))
                 Me.cmbUser.SelectedIndex = Me.cmbUser.Items.IndexOf(oRS("userDesc"))
             End If
+            oRS.Close()
+            oCon.Close()
 
             ' Filling the text boxes and combos above fires their change events, which clear
             ' gbSaved. It is set back to True after them, so a record that was only loaded is not
@@ -183,6 +185,7 @@ Public Class frmSetupPersons
 
         End While
         oRS.Close()
+        oCon.Close()
 
     End Sub
 
@@ -222,9 +225,9 @@ Public Class frmSetupPersons
             oCmd.Parameters.AddWithValue("@systemUserCde", oSystemUserCde)
             oCmd.Parameters.AddWithValue("@userCde", frmMain.guUserCde)
 
-            ' With no person selected, the record is inserted. Otherwise it is updated using the
+            ' With no person loaded, the record is inserted. Otherwise it is updated using the
             ' guPersonCde captured when the record was loaded.
-            If cmbPerson.SelectedIndex = -1 Then
+            If guPersonCde = Guid.Empty Then
                 oCmd.CommandText = " spInsertPersons @surname, @firstName, @personTypeCde, @companyCde, @systemUserCde, @userCde "
             Else
                 oCmd.CommandText = " spUpdatePersons @personCde, @surname, @firstName, @personTypeCde, @companyCde, @systemUserCde, @userCde, 0 "
@@ -233,6 +236,7 @@ Public Class frmSetupPersons
             End If
 
             oCmd.ExecuteNonQuery()
+            oCon.Close()
 
             gbSaved = True
 
@@ -266,7 +270,10 @@ Public Class frmSetupPersons
     End Sub
 
     Private Sub cmbPerson_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPerson.SelectedIndexChanged
+        ' A save clears the selection, so the chosen person is selected again.
+        Dim iSelected As Integer = cmbPerson.SelectedIndex
         CheckSave()
+        cmbPerson.SelectedIndex = iSelected
 
         Me.LoadFromDatabase()
     End Sub
@@ -289,6 +296,11 @@ Public Class frmSetupPersons
 
         Me.txtSurname.Text = ""
         Me.txtFirstName.Text = ""
+        guPersonCde = Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = Not (cmbPerson.Text = "")
         txtSurname.Select()
     End Sub
 

@@ -170,8 +170,11 @@ Public Class frmSetupProjects
 
     Private Sub cmbProjects_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProject.SelectedIndexChanged
         ' Runs before LoadFromDatabase, which overwrites txtProject and guProjectCde with the
-        ' newly selected project.
+        ' newly selected project. A save clears the selection, so the chosen project is selected
+        ' again.
+        Dim iSelected As Integer = cmbProject.SelectedIndex
         CheckSave()
+        cmbProject.SelectedIndex = iSelected
         LoadFromDatabase()
     End Sub
 

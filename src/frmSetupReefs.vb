@@ -36,13 +36,14 @@ Public Class frmSetupReefs
 
                 Dim CheckNull As New clsGarsavoSoftware
 
-                ' The unit to delete is looked up from the abbreviation in the text box, not from
-                ' the list selection.
-                guReefCde = CheckNull.GetReefCde(Me.txtReef.Text)
+                ' The unit to delete is looked up from the list selection, not from the
+                ' abbreviation in the text box.
+                guReefCde = CheckNull.GetReefCde(cmbReef.Text)
 
                 MyCommand.CommandText = " spDeleteReefs '" & Me.guReefCde.ToString & "' "
 
-                Dim MyDataReader As SqlDataReader = MyCommand.ExecuteReader
+                MyCommand.ExecuteNonQuery()
+                MyConnection.Close()
 
                 ' Marked saved before the reset so the deleted unit is not offered for saving.
                 gbSaved = True
@@ -93,6 +94,8 @@ Public Class frmSetupReefs
             End If
             Me.chkReef.Checked = MyDataReader.Item(3)
         End If
+        MyDataReader.Close()
+        MyConnection.Close()
 
         ' Must follow the field assignments, because they raise TextChanged and ChangeMade clears
         ' the flag.
@@ -130,6 +133,8 @@ Public Class frmSetupReefs
             cmbReef.Items.Add(MyDataReader.Item(2).ToString)
 
         End While
+        MyDataReader.Close()
+        MyConnection.Close()
 
     End Sub
 
@@ -152,9 +157,9 @@ Public Class frmSetupReefs
             ReefOrNot = "0"
         End If
 
-        ' No selection means the fields describe a new unit, so it is inserted; New sets the index
-        ' to -1.
-        If cmbReef.SelectedIndex = -1 Then
+        ' No loaded key means the fields describe a new unit, so it is inserted; New clears the
+        ' key.
+        If guReefCde = Guid.Empty Then
             MyCommand.CommandText = " spInsertReefs @FullName, @Reef, " & ReefOrNot & ", @Color, '" & frmMain.guUserCde.ToString & "' "
         Else
             MyCommand.CommandText = " spUpdateReefs '" & Me.guReefCde.ToString & "', @FullName, @Reef, " & ReefOrNot & ", @Color, '" & frmMain.guUserCde.ToString & "' "
@@ -169,6 +174,7 @@ Public Class frmSetupReefs
         End If
 
         MyCommand.ExecuteNonQuery()
+        MyConnection.Close()
 
         gbSaved = True
         ' The flag is set first so the CheckSave inside New does not prompt or save again.
@@ -193,7 +199,8 @@ Public Class frmSetupReefs
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        ColorDialog1.ShowDialog()
+        ' On Cancel the current colour stays.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Stored as a signed ARGB integer, e.g. Color.Red gives -65536, which FromArgb turns back
         ' into the colour.
@@ -235,7 +242,10 @@ Public Class frmSetupReefs
 
     Private Sub cmbReef_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbReef.SelectedIndexChanged
 
+        ' A save clears the selection, so the chosen unit is selected again.
+        Dim iSelected As Integer = cmbReef.SelectedIndex
         Call CheckSave()
+        cmbReef.SelectedIndex = iSelected
 
         Call LoadFromDatabase()
 
@@ -263,6 +273,11 @@ Public Class frmSetupReefs
 
         txtColor.BackColor = System.Drawing.Color.Orange
         chkReef.Checked = False
+        guReefCde = Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = (cmbReef.Text <> "")
 
         txtReef.Select()
 

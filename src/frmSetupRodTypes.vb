@@ -42,7 +42,8 @@ Public Class frmSetupRodTypes
                 oDBCommand.Parameters.AddWithValue("@RodType", txtRodType.Text)
                 oDBCommand.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
 
-                oDBCommand.ExecuteReader()
+                oDBCommand.ExecuteNonQuery()
+                oDBConnection.Close()
 
                 ' Cleared before PrepareScreen so its reset to a new entry does not ask to save
                 ' the deleted item.
@@ -93,6 +94,8 @@ Public Class frmSetupRodTypes
             txtRodType.Text = oDBDataReader.Item(1).ToString
 
         End If
+        oDBDataReader.Close()
+        oDBConnection.Close()
 
         ' Filling txtRodType above raises TextChanged, which marks the form unsaved. This resets
         ' the flag after the load, so it has to stay below that assignment.
@@ -129,6 +132,8 @@ Public Class frmSetupRodTypes
             ' code.
             cmbRodType.Items.Add(oDBDataReader.Item(1).ToString)
         Loop
+        oDBDataReader.Close()
+        oDBConnection.Close()
 
     End Sub
 
@@ -151,9 +156,9 @@ Public Class frmSetupRodTypes
 
         oGarsavo = New clsGarsavoSoftware
 
-        ' No combo selection means a new item is being entered. Otherwise the code cached by
+        ' No cached code means a new item is being entered. Otherwise the code cached by
         ' LoadFromDatabase identifies the row to update.
-        If cmbRodType.SelectedIndex = -1 Then
+        If guRTypeCde = Guid.Empty Then
 
             'Save brand new item
             oDBCommand.CommandText = " spInsertRodTypes @RodType, @UserCde "
@@ -171,6 +176,7 @@ Public Class frmSetupRodTypes
         End If
 
         oDBCommand.ExecuteNonQuery()
+        oDBConnection.Close()
 
         ' Must be set before the reset below. btnNew_Click calls CheckSave, which would otherwise
         ' ask to save again and call back into Save.
@@ -218,8 +224,10 @@ Public Class frmSetupRodTypes
     Private Sub cmbRodType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRodType.SelectedIndexChanged
 
         ' Runs before the load so pending edits can be saved before txtRodType is overwritten with
-        ' the chosen record.
+        ' the chosen record. A save clears the selection, so the chosen record is selected again.
+        Dim iSelected As Integer = cmbRodType.SelectedIndex
         Call CheckSave()
+        cmbRodType.SelectedIndex = iSelected
 
         Call LoadFromDatabase()
 
@@ -237,6 +245,11 @@ Public Class frmSetupRodTypes
 
         cmbRodType.SelectedIndex = -1
         txtRodType.Text = ""
+        guRTypeCde = Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = Not (cmbRodType.Text = "")
         txtRodType.Select()
 
     End Sub

@@ -354,8 +354,10 @@ Public Class frmSetupUnitsOfMeasures
     ' Returns:      None
     Private Sub cmbuom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUom.SelectedIndexChanged
 
-        ' check if save required
+        ' check if save required; a save clears the selection, so the chosen unit is selected again
+        Dim iSelected As Integer = cmbUom.SelectedIndex
         CheckSave()
+        cmbUom.SelectedIndex = iSelected
 
         ' we want to load this one
         LoadFromDatabase()

@@ -33,12 +33,13 @@ Public Class frmSetupUnitsOfMeasuresTypes
 
                 Dim locGarsavo As New clsGarsavoSoftware
 
-                ' The key is looked up from the text box name, not the list selection.
-                guUomTCde = locGarsavo.GetUomTypeCde(txtUomT.Text)
+                ' The key is looked up from the list selection, not the text box name.
+                guUomTCde = locGarsavo.GetUomTypeCde(cmbUomT.Text)
 
                 ' The signed-in user's key is passed so the delete is recorded against them.
                 locCmd.CommandText = " spDeleteUnitsOfMeasureTypes '" & guUomTCde.ToString & "', '" & frmMain.guUserCde.ToString & "'"
-                locCmd.ExecuteReader()
+                locCmd.ExecuteNonQuery()
+                locConn.Close()
 
                 gbSaved = True
 
@@ -76,6 +77,8 @@ Public Class frmSetupUnitsOfMeasuresTypes
 
             txtUomT.Text = locR(1).ToString
         End If
+        locR.Close()
+        locConn.Close()
 
         ' Must come after the text is set, because that change raises TextChanged and clears the
         ' flag.
@@ -106,6 +109,8 @@ Public Class frmSetupUnitsOfMeasuresTypes
         Do While locR.Read()
             cmbUomT.Items.Add((locR(1).ToString))
         Loop
+        locR.Close()
+        locConn.Close()
     End Sub
 
     Private Sub Save()
@@ -119,9 +124,9 @@ Public Class frmSetupUnitsOfMeasuresTypes
 
             Dim locGarsavo As New clsGarsavoSoftware
 
-            ' No selection means a new type, so it is inserted; otherwise the loaded key is
+            ' No loaded key means a new type, so it is inserted; otherwise the loaded key is
             ' updated.
-            If cmbUomT.SelectedIndex = -1 Then
+            If guUomTCde = System.Guid.Empty Then
                 locCmd.CommandText = " spInsertUnitsOfMeasureTypes @UomTDesc, '" & frmMain.guUserCde.ToString & "' "
             Else
                 locCmd.CommandText = " spUpdateUnitsOfMeasureTypes '" & guUomTCde.ToString & "', @UomTDesc, '" & frmMain.guUserCde.ToString & "' "
@@ -129,6 +134,7 @@ Public Class frmSetupUnitsOfMeasuresTypes
             locCmd.Parameters.AddWithValue("@UomTDesc", txtUomT.Text)
 
             locCmd.ExecuteNonQuery()
+            locConn.Close()
 
             ' Set before btnNew_Click so its CheckSave does not prompt again.
             gbSaved = True
@@ -167,8 +173,11 @@ Public Class frmSetupUnitsOfMeasuresTypes
 #Region "Control Events"
     Private Sub cmbuomt_SelectedIndexChanged(ByVal sender As Object, _
                                              ByVal e As System.EventArgs) Handles cmbUomT.SelectedIndexChanged
-        ' Prompt first, since loading replaces the text box contents.
+        ' Prompt first, since loading replaces the text box contents. A save clears the
+        ' selection, so the chosen type is selected again.
+        Dim iSelected As Integer = cmbUomT.SelectedIndex
         Call CheckSave()
+        cmbUomT.SelectedIndex = iSelected
 
         Call LoadFromDatabase()
     End Sub
@@ -184,6 +193,11 @@ Public Class frmSetupUnitsOfMeasuresTypes
 
         cmbUomT.SelectedIndex = -1
         txtUomT.Text = ""
+        guUomTCde = System.Guid.Empty
+        gbSaved = True
+        btnNew.Enabled = gbSaved
+        btnSave.Enabled = Not gbSaved
+        btnDelete.Enabled = cmbUomT.Text <> ""
         txtUomT.Select()
     End Sub
 

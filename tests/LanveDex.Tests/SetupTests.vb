@@ -28,12 +28,9 @@ Public Class SetupTests
         Pump()
     End Sub
 
-    ' Picks a list item; after a save the screens count as changed and ask first, answered No
-    Private Shared Sub Pick(ByVal poList As ComboBox, ByVal psText As String, Optional ByVal pbAsks As Boolean = False)
-        If pbAsks Then Answer("No")
+    Private Shared Sub Pick(ByVal poList As ComboBox, ByVal psText As String)
         poList.SelectedIndex = poList.Items.IndexOf(psText)
         Pump()
-        If pbAsks Then Assert.Equal(AskSave, Messages.Last)
     End Sub
 
     ' Acts on the next modal form once its answer has been given, so the action may itself wait
@@ -97,8 +94,10 @@ Public Class SetupTests
             loName.Text = "Item One"
             Press(loForm, "btnSave")
             Assert.Contains("Item One", Listed(loList))
+            ' The blank screen after a save has nothing to save
+            Assert.True(Ctl(Of Button)(loForm, "btnNew").Enabled)
 
-            Pick(loList, "Item One", True)
+            Pick(loList, "Item One")
             Assert.Equal("Item One", loName.Text)
             If psOther <> "" Then Assert.Equal(lsOther, loForm.Controls.Find(psOther, True)(0).Text)
             loName.Text = "Item Two"
@@ -106,7 +105,16 @@ Public Class SetupTests
             Assert.Contains("Item Two", Listed(loList))
             Assert.DoesNotContain("Item One", Listed(loList))
 
-            Pick(loList, "Item Two", True)
+            ' A new entry typed before another item is picked is inserted when the save prompt is
+            ' answered Yes, and the picked item is shown
+            FillOther(loForm, psOther)
+            loName.Text = "Item Three"
+            Answer("Yes")
+            Pick(loList, "Item Two")
+            Assert.Equal(AskSave, Messages.Last)
+            Assert.Equal("Item Two", loName.Text)
+            Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM " & psTable & " WHERE " & psColumn & " = @p0", "Item Three")))
+
             Answer("Yes")
             Press(loForm, "btnDelete")
             Assert.Equal("Are you sure you want to delete the current item?", Messages.Last)
@@ -161,7 +169,7 @@ Public Class SetupTests
                 Dim lbStored As Byte() = CType(Scalar("SELECT profileImage FROM Lithology WHERE lithologyDesc = @p0", "Banded Iron"), Byte())
                 Assert.Equal(lbPng, lbStored.Take(lbPng.Length).ToArray)
 
-                Pick(.cmbLithology, "Banded Iron", True)
+                Pick(.cmbLithology, "Banded Iron")
                 Assert.Equal(Color.Red.ToArgb, .txtPColor.BackColor.ToArgb)
                 Assert.Equal(lbPng, File.ReadAllBytes(.picPImage.ImageLocation))
             Finally
@@ -337,7 +345,7 @@ Public Class SetupTests
                 .btnSave.PerformClick()
                 Assert.Contains("Mokoena, Thabo", Listed(.cmbPerson))
 
-                Pick(.cmbPerson, "Mokoena, Thabo", True)
+                Pick(.cmbPerson, "Mokoena, Thabo")
                 Assert.Equal({"Mokoena", "Thabo", "Geologist", "Assay Laboratory", "admin"},
                              {.txtSurname.Text, .txtFirstName.Text, .cmbType.Text, .cmbCompany.Text, .cmbUser.Text})
                 .txtFirstName.Text = "Thabang"
@@ -345,7 +353,7 @@ Public Class SetupTests
                 Assert.Contains("Mokoena, Thabang", Listed(.cmbPerson))
                 Assert.DoesNotContain("Mokoena, Thabo", Listed(.cmbPerson))
 
-                Pick(.cmbPerson, "Mokoena, Thabang", True)
+                Pick(.cmbPerson, "Mokoena, Thabang")
                 Answer("Yes")
                 .btnDelete.PerformClick()
                 Assert.DoesNotContain("Mokoena, Thabang", Listed(.cmbPerson))
@@ -372,7 +380,7 @@ Public Class SetupTests
                 Assert.Contains("No 1 Shaft-10 Level-North-Line 1-", Listed(.cmbWP))
                 Assert.Equal(True, Scalar("SELECT panelCde IS NULL AND levelCde IS NOT NULL FROM WorkingPlaces WHERE otherDesc = @p0", "Stope A"))
 
-                Pick(.cmbWP, "No 1 Shaft-10 Level-North-Line 1-", True)
+                Pick(.cmbWP, "No 1 Shaft-10 Level-North-Line 1-")
                 Assert.Equal({"No 1 Shaft", "10 Level", "North", "Line 1", ""},
                              {.cmbShaft.Text, .cmbLevel.Text, .cmbDirection.Text, .cmbLine.Text, .cmbPanel.Text})
                 .btnUseAlias.PerformClick()
@@ -380,7 +388,9 @@ Public Class SetupTests
                 Assert.Contains("Stope A", Listed(.cmbWP))
                 Assert.DoesNotContain("No 1 Shaft-10 Level-North-Line 1-", Listed(.cmbWP))
 
-                Pick(.cmbWP, "Stope A", True)
+                Pick(.cmbWP, "Stope A")
+                ' Delete goes by the place picked, not by an edited name
+                .txtWP.Text = "Stope B"
                 Answer("Yes")
                 .btnDelete.PerformClick()
                 Assert.DoesNotContain("Stope A", Listed(.cmbWP))

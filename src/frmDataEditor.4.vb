@@ -120,11 +120,13 @@ Partial Public Class frmDataEditor
         bi = New clsGarsavoSoftware
 
         dr = bi.GetData("spGetAssays '" & grdAssays.Item(0, grdAssays.CurrentRow.Index).Value.ToString & "', NULL", frmMain.gsDataConnectionString)
-        guAssayCde = dr("assayCde")
-        txtAssayFrom.Text = dr("dFrom")
-        txtAssayTo.Text = dr("dTo")
-        cmbAssayUom.SelectedIndex = Me.cmbAssayUom.Items.IndexOf(dr("uomDesc"))
-        cmbAssayReef.SelectedIndex = Me.cmbAssayReef.Items.IndexOf(dr("reefDesc"))
+        If dr.HasRows Then
+            guAssayCde = dr("assayCde")
+            txtAssayFrom.Text = dr("dFrom")
+            txtAssayTo.Text = dr("dTo")
+            cmbAssayUom.SelectedIndex = Me.cmbAssayUom.Items.IndexOf(dr("uomDesc"))
+            cmbAssayReef.SelectedIndex = Me.cmbAssayReef.Items.IndexOf(dr("reefDesc"))
+        End If
 
         dr.Close()
         gbAssayNew = False
@@ -141,10 +143,12 @@ Partial Public Class frmDataEditor
         bi = New clsGarsavoSoftware
 
         dr = bi.GetData("spGetAssaysGrades '" & grdAssaysGrades.Item(0, grdAssaysGrades.CurrentRow.Index).Value.ToString & "', NULL", frmMain.gsDataConnectionString)
-        guAssaysGradesCde = dr("gradeCde")
-        txtAssayGradeValue.Text = dr("gradeValue")
-        cmbAssayCommodity.SelectedIndex = Me.cmbAssayCommodity.Items.IndexOf(dr("mineralAbbr"))
-        cmbAssayGradeUom.SelectedIndex = Me.cmbAssayGradeUom.Items.IndexOf(dr("uomDesc"))
+        If dr.HasRows Then
+            guAssaysGradesCde = dr("gradeCde")
+            txtAssayGradeValue.Text = dr("gradeValue")
+            cmbAssayCommodity.SelectedIndex = Me.cmbAssayCommodity.Items.IndexOf(dr("mineralAbbr"))
+            cmbAssayGradeUom.SelectedIndex = Me.cmbAssayGradeUom.Items.IndexOf(dr("uomDesc"))
+        End If
 
         dr.Close()
         gbAssaysGradesNew = False
@@ -423,14 +427,16 @@ Partial Public Class frmDataEditor
         bi = New clsGarsavoSoftware
 
         dr = bi.GetData("spGetCoreInfo '" & grdCoreInfo.Item(0, grdCoreInfo.CurrentRow.Index).Value.ToString & "', NULL, NULL, NULL", frmMain.gsDataConnectionString)
-        guCoreInfoCde = dr("coreCde")
-        txtCoreFrom.Text = dr("dFrom")
-        txtCoreTo.Text = dr("dTo")
-        txtCoreCoreSize.Text = dr("coreSize")
-        txtCoreRemarks.Text = dr("remarks").ToString
-        cmbCoreContractor.SelectedIndex = Me.cmbCoreContractor.Items.IndexOf(CType(dr("companyDesc").ToString, String))
-        cmbCoreRodType.SelectedIndex = Me.cmbCoreRodType.Items.IndexOf(CType(dr("rodTypeDesc").ToString, String))
-        cmbCoreUOM.SelectedIndex = Me.cmbCoreUOM.Items.IndexOf(CType(dr("uomDesc").ToString, String))
+        If dr.HasRows Then
+            guCoreInfoCde = dr("coreCde")
+            txtCoreFrom.Text = dr("dFrom")
+            txtCoreTo.Text = dr("dTo")
+            txtCoreCoreSize.Text = dr("coreSize")
+            txtCoreRemarks.Text = dr("remarks").ToString
+            cmbCoreContractor.SelectedIndex = Me.cmbCoreContractor.Items.IndexOf(CType(dr("companyDesc").ToString, String))
+            cmbCoreRodType.SelectedIndex = Me.cmbCoreRodType.Items.IndexOf(CType(dr("rodTypeDesc").ToString, String))
+            cmbCoreUOM.SelectedIndex = Me.cmbCoreUOM.Items.IndexOf(CType(dr("uomDesc").ToString, String))
+        End If
 
         dr.Close()
         gbCoreInfoNew = False

@@ -95,29 +95,31 @@ Partial Public Class frmDataEditor
         Dim clsGarsavoSoftware As New clsGarsavoSoftware
         Dim sdrGetData As SqlClient.SqlDataReader
         sdrGetData = clsGarsavoSoftware.GetData("spGetGeology '" & grdGeology.Item(0, grdGeology.CurrentRow.Index).Value.ToString & "', NULL", frmMain.gsDataConnectionString)
-        guGeologyCde = sdrGetData.Item("geologyCde")
-        txtGeologyCoreBearingAngle.Text = sdrGetData.Item("coreBearingAngle").ToString
-        txtGeologyFrom.Text = sdrGetData.Item("dFrom")
-        txtGeologyRemarks.Text = sdrGetData.Item("remarks").ToString
-        txtGeologySpecificGravity.Text = sdrGetData.Item("specificGravity").ToString
-        txtGeologyTo.Text = sdrGetData.Item("dTo")
-        cmbGeologyLithology.SelectedIndex = cmbGeologyLithology.Items.IndexOf(sdrGetData.Item("lithologyDesc"))
-        cmbGeologyCoreBearingAngleType.SelectedIndex = cmbGeologyCoreBearingAngleType.Items.IndexOf(sdrGetData.Item("coreBearingTypeDesc").ToString)
-        cmbGeologyGeologist.SelectedIndex = cmbGeologyGeologist.Items.IndexOf(sdrGetData.Item("geologistName"))
-        cmbGeologyReef.SelectedIndex = cmbGeologyReef.Items.IndexOf(sdrGetData.Item("reefName"))
-        cmbGeologyUOM.SelectedIndex = cmbGeologyUOM.Items.IndexOf(sdrGetData.Item("uomDesc"))
-        cmbGeologyColour.SelectedIndex = cmbGeologyColour.Items.IndexOf(sdrGetData.Item("colouringDesc").ToString)
-        cmbGeologyWeathering.SelectedIndex = cmbGeologyWeathering.Items.IndexOf(sdrGetData.Item("weatheringDesc").ToString)
-        cmbGeologyRoundness.SelectedIndex = cmbGeologyRoundness.Items.IndexOf(sdrGetData.Item("roundnessDesc").ToString)
-        cmbGeologySorting.SelectedIndex = cmbGeologySorting.Items.IndexOf(sdrGetData.Item("sortingDesc").ToString)
-        cmbGeologyPacking.SelectedIndex = cmbGeologyPacking.Items.IndexOf(sdrGetData.Item("packingDesc").ToString)
-        cmbGeologyAssembly.SelectedIndex = cmbGeologyAssembly.Items.IndexOf(sdrGetData.Item("assemblageDesc").ToString)
-        cmbGeologyMaturity.SelectedIndex = cmbGeologyMaturity.Items.IndexOf(sdrGetData.Item("maturityDesc").ToString)
-        cmbGeologyPosition.SelectedIndex = cmbGeologyPosition.Items.IndexOf(sdrGetData.Item("positionDesc").ToString)
-        cmbGeologyMineralType.SelectedIndex = cmbGeologyMineralType.Items.IndexOf(sdrGetData.Item("mineralTypeDesc").ToString)
-        cmbGeologyOccurrence.SelectedIndex = cmbGeologyOccurrence.Items.IndexOf(sdrGetData.Item("occurrenceDesc").ToString)
-        cmbGeologyGrading.SelectedIndex = cmbGeologyGrading.Items.IndexOf(sdrGetData.Item("gradingDesc").ToString)
-        cmbGeologyContact.SelectedIndex = cmbGeologyContact.Items.IndexOf(sdrGetData.Item("contactDesc").ToString)
+        If sdrGetData.HasRows Then
+            guGeologyCde = sdrGetData.Item("geologyCde")
+            txtGeologyCoreBearingAngle.Text = sdrGetData.Item("coreBearingAngle").ToString
+            txtGeologyFrom.Text = sdrGetData.Item("dFrom")
+            txtGeologyRemarks.Text = sdrGetData.Item("remarks").ToString
+            txtGeologySpecificGravity.Text = sdrGetData.Item("specificGravity").ToString
+            txtGeologyTo.Text = sdrGetData.Item("dTo")
+            cmbGeologyLithology.SelectedIndex = cmbGeologyLithology.Items.IndexOf(sdrGetData.Item("lithologyDesc"))
+            cmbGeologyCoreBearingAngleType.SelectedIndex = cmbGeologyCoreBearingAngleType.Items.IndexOf(sdrGetData.Item("coreBearingTypeDesc").ToString)
+            cmbGeologyGeologist.SelectedIndex = cmbGeologyGeologist.Items.IndexOf(sdrGetData.Item("geologistName"))
+            cmbGeologyReef.SelectedIndex = cmbGeologyReef.Items.IndexOf(sdrGetData.Item("reefName"))
+            cmbGeologyUOM.SelectedIndex = cmbGeologyUOM.Items.IndexOf(sdrGetData.Item("uomDesc"))
+            cmbGeologyColour.SelectedIndex = cmbGeologyColour.Items.IndexOf(sdrGetData.Item("colouringDesc").ToString)
+            cmbGeologyWeathering.SelectedIndex = cmbGeologyWeathering.Items.IndexOf(sdrGetData.Item("weatheringDesc").ToString)
+            cmbGeologyRoundness.SelectedIndex = cmbGeologyRoundness.Items.IndexOf(sdrGetData.Item("roundnessDesc").ToString)
+            cmbGeologySorting.SelectedIndex = cmbGeologySorting.Items.IndexOf(sdrGetData.Item("sortingDesc").ToString)
+            cmbGeologyPacking.SelectedIndex = cmbGeologyPacking.Items.IndexOf(sdrGetData.Item("packingDesc").ToString)
+            cmbGeologyAssembly.SelectedIndex = cmbGeologyAssembly.Items.IndexOf(sdrGetData.Item("assemblageDesc").ToString)
+            cmbGeologyMaturity.SelectedIndex = cmbGeologyMaturity.Items.IndexOf(sdrGetData.Item("maturityDesc").ToString)
+            cmbGeologyPosition.SelectedIndex = cmbGeologyPosition.Items.IndexOf(sdrGetData.Item("positionDesc").ToString)
+            cmbGeologyMineralType.SelectedIndex = cmbGeologyMineralType.Items.IndexOf(sdrGetData.Item("mineralTypeDesc").ToString)
+            cmbGeologyOccurrence.SelectedIndex = cmbGeologyOccurrence.Items.IndexOf(sdrGetData.Item("occurrenceDesc").ToString)
+            cmbGeologyGrading.SelectedIndex = cmbGeologyGrading.Items.IndexOf(sdrGetData.Item("gradingDesc").ToString)
+            cmbGeologyContact.SelectedIndex = cmbGeologyContact.Items.IndexOf(sdrGetData.Item("contactDesc").ToString)
+        End If
         sdrGetData.Close()
         gbGeologyNew = False
     End Sub

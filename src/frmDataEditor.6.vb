@@ -125,13 +125,15 @@ Partial Public Class frmDataEditor
 
         Dim lrReader As SqlClient.SqlDataReader = goGarsavoSoftware.GetData("spGetRecovery '" & grdRecovery.Item(0, grdRecovery.CurrentRow.Index).Value.ToString _
                                                                      & "', NULL, NULL, NULL", frmMain.gsDataConnectionString)
-        guRecoveryCde = lrReader.Item("recoveryCde")
-        txtRecoveryCoreLength.Text = lrReader.Item("coreLength")
-        txtRecoveryFrom.Text = lrReader.Item("dFrom")
-        txtRecoveryRemarks.Text = lrReader.Item("remarks").ToString
-        txtRecoveryTo.Text = lrReader.Item("dTo")
-        cmbRecoveryUom.SelectedIndex = cmbRecoveryUom.Items.IndexOf(lrReader.Item("uomDesc"))
-        txtRQD.Text = lrReader.Item("RQD").ToString
+        If lrReader.HasRows Then
+            guRecoveryCde = lrReader.Item("recoveryCde")
+            txtRecoveryCoreLength.Text = lrReader.Item("coreLength")
+            txtRecoveryFrom.Text = lrReader.Item("dFrom")
+            txtRecoveryRemarks.Text = lrReader.Item("remarks").ToString
+            txtRecoveryTo.Text = lrReader.Item("dTo")
+            cmbRecoveryUom.SelectedIndex = cmbRecoveryUom.Items.IndexOf(lrReader.Item("uomDesc"))
+            txtRQD.Text = lrReader.Item("RQD").ToString
+        End If
 
         lrReader.Close()
 

@@ -116,6 +116,7 @@ Public Class DataEditorTests
         Assert.Equal("Re-surveyed", Scalar("SELECT remarks FROM Collars WHERE collarCde = @p0", luCde))
 
         ' Shown again in a reopened editor, the collar has its project and phase, and Apply keeps them
+        Scalar("INSERT INTO Projects (projectDesc) VALUES (@p0)", "No phases yet")
         ed.btnCollarClose.PerformClick()
         Pump()
         ed = OpenEditor()
@@ -128,6 +129,9 @@ Public Class DataEditorTests
         ed.btnCollarSave.PerformClick()
         Pump()
         Assert.Equal("Phase 1", Scalar("SELECT p.phaseDesc FROM Collars c JOIN ProjectsPhases p ON p.phaseCde = c.phaseCde WHERE c.collarCde = @p0", luCde))
+        ' A project with no phases lists none
+        ed.cmbCollarProject.SelectedIndex = ed.cmbCollarProject.Items.IndexOf("No phases yet")
+        Assert.Equal(0, ed.cmbCollarProjectPhase.Items.Count)
         ClickRow(ed.grdCollars, RowOf(ed.grdCollars, "boreholeID", lsId))
 
         Answer("Yes")
@@ -298,6 +302,14 @@ Public Class DataEditorTests
         ed.txtCoreCoreSize.Text = "47.6"
         ed.cmbCoreContractor.SelectedIndex = ed.cmbCoreContractor.Items.IndexOf("Contract Drilling")
         ed.cmbCoreRodType.SelectedIndex = ed.cmbCoreRodType.Items.IndexOf("NQ")
+        ' Text where a number belongs is refused
+        ed.txtCoreCoreSize.Text = "NQ size"
+        Answer("OK")
+        ed.btnCoreApply.PerformClick()
+        Pump()
+        Assert.Equal("Please enter numeric values in the numeric fields.", Messages.Last)
+        Assert.Empty(Values(ed.grdCoreInfo, "coreCde"))
+        ed.txtCoreCoreSize.Text = "47.6"
         ed.btnCoreApply.PerformClick()
         Pump()
         Assert.Equal({"25.5"}, Values(ed.grdCoreInfo, "dTo"))

@@ -162,6 +162,20 @@ Public Class DesurveyTests
     End Sub
 
     <Fact>
+    Public Sub MergeWithoutAssayAndGeologyTakesNoGeologyFromAnEarlierMerge()
+        For Each lsTable As String In {"Geology", "CoreInfo"}
+            Dim loEditor As frmDataEditor = UseNewDataSet("DSV " & lsTable, lsTable)
+            Answer("Yes")
+            Answer("OK")
+            loEditor.btnDesurvey.PerformClick()
+            Pump()
+            ' Mono's grid cannot drop the columns around a current cell
+            loEditor.grdDesurvey.CurrentCell = Nothing
+        Next
+        Assert.Equal("DSV-A 0-10", Intervals(Forms.frmDataEditor.grdDesurvey))
+    End Sub
+
+    <Fact>
     Public Sub SavedDesurveyIsShownAgainFromTheDatabase()
         Dim loEditor As frmDataEditor = UseNewDataSet("DSV save", "Assay", "Geology", "Survey")
         Answer("No")

@@ -171,6 +171,11 @@ Public Class SetupTests
 
                 Pick(.cmbLithology, "Banded Iron")
                 Assert.Equal(Color.Red.ToArgb, .txtPColor.BackColor.ToArgb)
+                ' A cancelled colour dialog keeps the shown colour, whatever the dialog last held
+                .cdColor.Color = Color.Blue
+                Answer("Cancel")
+                .btnColor.PerformClick()
+                Assert.Equal(Color.Red.ToArgb.ToString, .txtPColor.Text)
                 Assert.Equal(lbPng, File.ReadAllBytes(.picPImage.ImageLocation))
             Finally
                 .Close()
@@ -438,6 +443,10 @@ Public Class SetupTests
                 .txtCo.Text = "Pyrite"
                 .btnSave.PerformClick()
                 Assert.Contains("Pyrite", Column(.grdFields, 1))
+                ' Cancel puts the list back in browse state, with nothing to save
+                .btnNew.PerformClick()
+                .btnCancel.PerformClick()
+                Assert.False(.btnSave.Enabled)
 
                 SelectRow(.grdFields, 1, "Pyrite")
                 .btnEdit.PerformClick()

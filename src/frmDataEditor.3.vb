@@ -46,7 +46,7 @@ Partial Public Class frmDataEditor
     End Sub
 
     Private Sub SaveCollar()
-        If CheckMandtoryFields_OnPanel(pnlCollar) = False Then Exit Sub
+        If CheckMandatoryFields_OnPanel(pnlCollar) = False Then Exit Sub
         For Each txtNumeric As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtCollarXCollar, txtCollarYCollar, txtCollarZCollar, txtCollarXCollar2, txtCollarYCollar2, txtCollarZCollar2, txtCollarDatumXY, txtCollarDatumZ, txtCollarCasingSize, txtCollarCasingLength, txtCollarHoleDepth, txtPlannedID}
             If Not IsNumericEntry(txtNumeric.Text) Then
                 MessageBox.Show("Please enter a valid number.", Me.Text)

@@ -182,7 +182,7 @@ Partial Public Class frmDataEditor
 
         Dim bi As clsGarsavoSoftware
 
-        If Not CheckMandtoryFields_OnPanel(pnlAssay) Then Exit Sub
+        If Not CheckMandatoryFields_OnPanel(pnlAssay) Then Exit Sub
 
         bi = New clsGarsavoSoftware
 
@@ -210,7 +210,7 @@ Partial Public Class frmDataEditor
 
         Dim bi As clsGarsavoSoftware
 
-        If Not CheckMandtoryFields_OnPanel(pnlAssayGrade) Then Exit Sub
+        If Not CheckMandatoryFields_OnPanel(pnlAssayGrade) Then Exit Sub
 
         bi = New clsGarsavoSoftware
 

@@ -3,7 +3,7 @@ Partial Public Class frmDataEditor
 
     Private Sub SaveCoreInfo()
         '*** Check mandatory fields have been completed.
-        If CheckMandtoryFields_OnPanel(pnlCoreInfo) = False Then Exit Sub
+        If CheckMandatoryFields_OnPanel(pnlCoreInfo) = False Then Exit Sub
 
         '*** Check numeric fields hold numbers.
         Dim lsFrom As String = Nothing

@@ -2,7 +2,7 @@ Partial Public Class frmDataEditor
     Inherits System.Windows.Forms.Form
 
     Private Sub SaveGeology()
-        If CheckMandtoryFields_OnPanel(pnlGeology) = False Then Exit Sub
+        If CheckMandatoryFields_OnPanel(pnlGeology) = False Then Exit Sub
 
         Dim goGarsavoSoftware = New clsGarsavoSoftware
 

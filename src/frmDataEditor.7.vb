@@ -8,7 +8,7 @@ Partial Public Class frmDataEditor
     ''' </summary>
     Private Sub SaveRecovery()
         'check if all mandatory fields have been populated
-        If Not CheckMandtoryFields_OnPanel(pnlRecovery) Then
+        If Not CheckMandatoryFields_OnPanel(pnlRecovery) Then
             Exit Sub
         End If
 
@@ -154,7 +154,7 @@ Partial Public Class frmDataEditor
     ''' </summary>
     Private Sub SaveStrat()
         'check if all mandatory fields have been populated
-        If Not CheckMandtoryFields_OnPanel(pnlStrat) Then
+        If Not CheckMandatoryFields_OnPanel(pnlStrat) Then
             Exit Sub
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class frmDataEditor
     ''' </summary>
     Private Sub SaveSurvey()
         'check if all mandatory fields have been populated
-        If Not CheckMandtoryFields_OnPanel(pnlSurvey) Then
+        If Not CheckMandatoryFields_OnPanel(pnlSurvey) Then
             Exit Sub
         End If
 
@@ -590,7 +590,7 @@ Partial Public Class frmDataEditor
     ''' <summary>
     ''' Checks all of the control within a passed panel to see if any of the controls have the Mandatory color. If they have then the text is checked to see if it has been populated.
     ''' </summary>
-    Private Function CheckMandtoryFields_OnPanel(ByRef ppPanelToCheck As Windows.Forms.Panel) As Boolean
+    Private Function CheckMandatoryFields_OnPanel(ByRef ppPanelToCheck As Windows.Forms.Panel) As Boolean
         Dim liLoop As Integer
         Dim lbCheckPassed As Boolean = True
 
@@ -610,7 +610,7 @@ Partial Public Class frmDataEditor
             MessageBox.Show("You have not completed all the required information, please do so before attempting to save", Me.Text)
         End If
 
-        CheckMandtoryFields_OnPanel = lbCheckPassed
+        CheckMandatoryFields_OnPanel = lbCheckPassed
     End Function
 
 

@@ -242,7 +242,7 @@ Partial Public Class frmDataEditor
 
     End Sub
 
-    Private Sub btnAssayFiler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAssayFilter.Click
+    Private Sub btnAssayFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAssayFilter.Click
 
         ' Filtering is allowed only while the data set panel is hidden. A visible panel means no
         ' data set is in use.

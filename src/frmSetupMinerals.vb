@@ -161,7 +161,7 @@ Public Class frmSetupMinerals
         Me.Close()
     End Sub
 
-    Private Sub cmbCType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMineral.SelectedIndexChanged
+    Private Sub cmbMineral_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMineral.SelectedIndexChanged
         ' Asks about unsaved edits to the previous item before LoadFromDatabase overwrites the
         ' text boxes.
         Dim iSelected As Integer = cmbMineral.SelectedIndex
@@ -174,7 +174,7 @@ Public Class frmSetupMinerals
         End If
     End Sub
 
-    Private Sub txtCtype_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMineral.TextChanged
+    Private Sub txtMineral_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMineral.TextChanged
         ChangeMade()
     End Sub
 
@@ -208,7 +208,7 @@ Public Class frmSetupMinerals
     Private Sub txtAbbr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAbbr.KeyDown
         ' The abbreviation box has no TextChanged handler, so any key press in it marks the form
         ' as unsaved through the name box's handler.
-        txtCtype_TextChanged(sender, e)
+        txtMineral_TextChanged(sender, e)
     End Sub
 
     Private Sub btnRange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRange.Click

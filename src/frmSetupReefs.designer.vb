@@ -33,8 +33,8 @@ Partial Class frmSetupReefs
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.txtColor = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
+        Me.btnColor = New System.Windows.Forms.Button
+        Me.cdColor = New System.Windows.Forms.ColorDialog
         Me.chkReef = New System.Windows.Forms.CheckBox
         Me.txtFullName = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
@@ -143,14 +143,14 @@ Partial Class frmSetupReefs
         Me.Label3.TabIndex = 83
         Me.Label3.Text = "Display Colour:"
         '
-        'Button5
+        'btnColor
         '
-        Me.Button5.Location = New System.Drawing.Point(109, 231)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(180, 23)
-        Me.Button5.TabIndex = 4
-        Me.Button5.Text = "Pick a Colour..."
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.btnColor.Location = New System.Drawing.Point(109, 231)
+        Me.btnColor.Name = "btnColor"
+        Me.btnColor.Size = New System.Drawing.Size(180, 23)
+        Me.btnColor.TabIndex = 4
+        Me.btnColor.Text = "Pick a Colour..."
+        Me.btnColor.UseVisualStyleBackColor = True
         '
         'chkReef
         '
@@ -189,7 +189,7 @@ Partial Class frmSetupReefs
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.txtFullName)
         Me.Controls.Add(Me.chkReef)
-        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.btnColor)
         Me.Controls.Add(Me.txtColor)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.PictureBox1)
@@ -225,8 +225,8 @@ Partial Class frmSetupReefs
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents txtColor As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents btnColor As System.Windows.Forms.Button
+    Friend WithEvents cdColor As System.Windows.Forms.ColorDialog
     Friend WithEvents chkReef As System.Windows.Forms.CheckBox
     Friend WithEvents txtFullName As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -34,11 +34,11 @@ Public Class frmSetupReefs
                 MyCommand = New SqlCommand
                 MyCommand.Connection = MyConnection
 
-                Dim CheckNull As New clsGarsavoSoftware
+                Dim MyGarsavo As New clsGarsavoSoftware
 
                 ' The unit to delete is looked up from the list selection, not from the
                 ' abbreviation in the text box.
-                guReefCde = CheckNull.GetReefCde(cmbReef.Text)
+                guReefCde = MyGarsavo.GetReefCde(cmbReef.Text)
 
                 MyCommand.CommandText = " spDeleteReefs '" & Me.guReefCde.ToString & "' "
 
@@ -104,10 +104,10 @@ Public Class frmSetupReefs
         btnSave.Enabled = Not gbSaved
         btnDelete.Enabled = (cmbReef.Text <> "")
 
-        Dim CheckNull As New clsGarsavoSoftware
+        Dim MyGarsavo As New clsGarsavoSoftware
 
         ' Save uses this code when it updates an existing unit.
-        guReefCde = CheckNull.GetReefCde(cmbReef.Text)
+        guReefCde = MyGarsavo.GetReefCde(cmbReef.Text)
 
     End Sub
 
@@ -148,7 +148,7 @@ Public Class frmSetupReefs
         MyCommand = New SqlCommand
         MyCommand.Connection = MyConnection
 
-        Dim CheckNull As New clsGarsavoSoftware
+        Dim MyGarsavo As New clsGarsavoSoftware
         Dim ReefOrNot As String
 
         If Me.chkReef.Checked then
@@ -197,15 +197,15 @@ Public Class frmSetupReefs
 
 #Region "Control Changes"
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub btnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
 
         ' On Cancel the current colour stays.
-        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If cdColor.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Stored as a signed ARGB integer, e.g. Color.Red gives -65536, which FromArgb turns back
         ' into the colour.
-        txtColor.Text = ColorDialog1.Color.ToArgb()
-        txtColor.BackColor = ColorDialog1.Color
+        txtColor.Text = cdColor.Color.ToArgb()
+        txtColor.BackColor = cdColor.Color
 
         ' The text change above does not go through ChangeMade, so the unsaved flag is set here.
         gbSaved = False

@@ -36,7 +36,7 @@ Partial Class frmSetupStratigraphyTypes
         Me.btnClose = New System.Windows.Forms.Button
         Me.btnDelete = New System.Windows.Forms.Button
         Me.btnNew = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnEdit = New System.Windows.Forms.Button
         CType(Me.GarsavoSoftwareDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GarsavoSoftwareDataSetBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grdStratTypes, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -143,14 +143,14 @@ Partial Class frmSetupStratigraphyTypes
         Me.btnNew.Text = "New..."
         Me.btnNew.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnEdit
         '
-        Me.Button1.Location = New System.Drawing.Point(294, 278)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 102
-        Me.Button1.Text = "Edit"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnEdit.Location = New System.Drawing.Point(294, 278)
+        Me.btnEdit.Name = "btnEdit"
+        Me.btnEdit.Size = New System.Drawing.Size(75, 23)
+        Me.btnEdit.TabIndex = 102
+        Me.btnEdit.Text = "Edit"
+        Me.btnEdit.UseVisualStyleBackColor = True
         '
         'frmSetupStratigraphyTypes
         '
@@ -158,7 +158,7 @@ Partial Class frmSetupStratigraphyTypes
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(539, 308)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnEdit)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnDelete)
         Me.Controls.Add(Me.btnNew)
@@ -191,5 +191,5 @@ Partial Class frmSetupStratigraphyTypes
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnDelete As System.Windows.Forms.Button
     Friend WithEvents btnNew As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnEdit As System.Windows.Forms.Button
 End Class

@@ -29,7 +29,7 @@ Public Class frmSetupStratigraphyTypes
         LoadExistingRecords()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If grdStratTypes.RowCount > 0 Then
             frmSetupStratigraphyTypesEdit.gbNew = False
             frmSetupStratigraphyTypesEdit.ShowDialog()

@@ -88,7 +88,7 @@ Public Class frmSetupUserDefinedFields
         cn.Close()
 
     End Sub
-    Private Sub frmSetupCompanies_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmSetupUserDefinedFields_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -111,7 +111,7 @@ Public Class frmSetupUserDefinedFields
             e.Cancel = True
         End If
     End Sub
-    Private Sub frmSetupUserDefinedGeologyFields_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSetupUserDefinedFields_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFromDatabase()
     End Sub
     Private Sub txtFields_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtField1.TextChanged, txtField7.TextChanged, txtField6.TextChanged, txtField5.TextChanged, txtField4.TextChanged, txtField3.TextChanged, txtField2.TextChanged, txtField10.TextChanged, txtField9.TextChanged, txtField8.TextChanged

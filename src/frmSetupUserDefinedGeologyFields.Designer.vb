@@ -29,7 +29,7 @@ Partial Class frmSetupUserDefinedGeologyFields
         Me.btnSave = New System.Windows.Forms.Button()
         Me.btnDelete = New System.Windows.Forms.Button()
         Me.btnNew = New System.Windows.Forms.Button()
-        Me.txtCo = New System.Windows.Forms.TextBox()
+        Me.txtName = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.grdFields = New System.Windows.Forms.DataGridView()
         Me.GUID = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -108,15 +108,15 @@ Partial Class frmSetupUserDefinedGeologyFields
         Me.btnNew.Text = "New..."
         Me.btnNew.UseVisualStyleBackColor = True
         '
-        'txtCo
+        'txtName
         '
-        Me.txtCo.BackColor = System.Drawing.Color.Orange
-        Me.txtCo.Enabled = False
-        Me.txtCo.Location = New System.Drawing.Point(26, 164)
-        Me.txtCo.MaxLength = 48
-        Me.txtCo.Name = "txtCo"
-        Me.txtCo.Size = New System.Drawing.Size(261, 20)
-        Me.txtCo.TabIndex = 2
+        Me.txtName.BackColor = System.Drawing.Color.Orange
+        Me.txtName.Enabled = False
+        Me.txtName.Location = New System.Drawing.Point(26, 164)
+        Me.txtName.MaxLength = 48
+        Me.txtName.Name = "txtName"
+        Me.txtName.Size = New System.Drawing.Size(261, 20)
+        Me.txtName.TabIndex = 2
         '
         'Label2
         '
@@ -192,7 +192,7 @@ Partial Class frmSetupUserDefinedGeologyFields
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnDelete)
         Me.Controls.Add(Me.btnNew)
-        Me.Controls.Add(Me.txtCo)
+        Me.Controls.Add(Me.txtName)
         Me.Controls.Add(Me.Label2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -215,7 +215,7 @@ Partial Class frmSetupUserDefinedGeologyFields
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents btnDelete As System.Windows.Forms.Button
     Friend WithEvents btnNew As System.Windows.Forms.Button
-    Friend WithEvents txtCo As System.Windows.Forms.TextBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents grdFields As System.Windows.Forms.DataGridView
     Friend WithEvents btnEdit As System.Windows.Forms.Button

@@ -42,14 +42,14 @@ Public Class frmSetupUserDefinedGeologyFields
 
         'Set control enables for initial form load
         cmbGeologyField.Enabled = True
-        txtCo.Enabled = False
+        txtName.Enabled = False
         grdFields.Enabled = True
         btnEdit.Enabled = False
         btnCancel.Visible = False
         btnClose.Visible = True
         btnNew.Enabled = True
         btnSave.Enabled = False
-        txtCo.Text = String.Empty
+        txtName.Text = String.Empty
 
         'Read from results
         Dim i As Integer
@@ -64,7 +64,7 @@ Public Class frmSetupUserDefinedGeologyFields
                 i = i + 1
                 ' The text box starts with the first entry's description.
                 If i = 1 Then
-                    txtCo.Text = objRead.Item(1).ToString()
+                    txtName.Text = objRead.Item(1).ToString()
 
                 End If
             Loop
@@ -86,7 +86,7 @@ Public Class frmSetupUserDefinedGeologyFields
         'Copy contents of name text box on form to the relevant database table
 
         'Check for null entries
-        If txtCo.Text <> "" Then
+        If txtName.Text <> "" Then
 
             'Create a connection and a command object
             Dim con As SqlConnection = New SqlConnection(frmMain.gsDataConnectionString)
@@ -103,7 +103,7 @@ Public Class frmSetupUserDefinedGeologyFields
 
                 'Create stored procedure that inserts new geology user defined object
                 cmd.CommandText = " spInsertGeologyUserDefined" + CStr(giUserDefinedNo) + " @NewName"
-                cmd.Parameters.AddWithValue("@NewName", txtCo.Text)
+                cmd.Parameters.AddWithValue("@NewName", txtName.Text)
             Else
 
                 ' The rename is keyed on the hidden first column of the current row, not on the
@@ -113,7 +113,7 @@ Public Class frmSetupUserDefinedGeologyFields
 
                 cmd.CommandText = " spUpdateGeologyUserDefined" + CStr(giUserDefinedNo) + " @OldName, @NewName"
                 cmd.Parameters.AddWithValue("@OldName", OldName)
-                cmd.Parameters.AddWithValue("@NewName", txtCo.Text)
+                cmd.Parameters.AddWithValue("@NewName", txtName.Text)
 
             End If
 
@@ -128,7 +128,7 @@ Public Class frmSetupUserDefinedGeologyFields
 
     End Sub
 
-    Private Sub frmSetupCompanies_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmSetupUserDefinedGeologyFields_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Dispose()
     End Sub
 
@@ -147,7 +147,7 @@ Public Class frmSetupUserDefinedGeologyFields
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         'Clear text box ready for entry of a new lookup
         EditOrAdd = "ADD"
-        txtCo.Enabled = True
+        txtName.Enabled = True
         ' List and row choice are locked so the list number and current row stay fixed until Save
         ' or Cancel.
         cmbGeologyField.Enabled = False
@@ -158,8 +158,8 @@ Public Class frmSetupUserDefinedGeologyFields
         btnSave.Enabled = True
         btnClose.Visible = False
         btnCancel.Visible = True
-        txtCo.Text = String.Empty
-        txtCo.Focus()
+        txtName.Text = String.Empty
+        txtName.Focus()
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -212,12 +212,12 @@ Public Class frmSetupUserDefinedGeologyFields
         btnCancel.Visible = True
         btnEdit.Enabled = False
         btnNew.Enabled = False
-        txtCo.Enabled = True
+        txtName.Enabled = True
         EditOrAdd = "EDIT"
-        txtCo.Focus()
+        txtName.Focus()
     End Sub
 
-    Private Sub txtCo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCo.TextChanged
+    Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         ' Clearing the text box during a reload also raises this, so Save follows the mode rather
         ' than the text.
         If EditOrAdd = "ADD" Or EditOrAdd = "EDIT" Then
@@ -239,7 +239,7 @@ Public Class frmSetupUserDefinedGeologyFields
         If grdFields.CurrentRow Is Nothing Then Exit Sub
         i = grdFields.CurrentRow.Index
         If grdFields.Rows.Count > 0 And i >= 0 Then
-            txtCo.Text = grdFields.Item(1, i).Value.ToString()
+            txtName.Text = grdFields.Item(1, i).Value.ToString()
 
 
         End If

@@ -218,7 +218,7 @@ Public Class SetupTests
                        loEdit.txtSType.Text = "Test Strat B"
                        loEdit.btnSave.PerformClick()
                    End Sub)
-            Forms.frmSetupStratigraphyTypes.Button1.PerformClick()
+            Forms.frmSetupStratigraphyTypes.btnEdit.PerformClick()
             Pump()
             Assert.Equal("9", lsNo)
             Assert.Equal(Color.Blue.ToArgb, liColor)
@@ -440,7 +440,7 @@ Public Class SetupTests
             Try
                 Pick(.cmbGeologyField, "User Defined 2")
                 .btnNew.PerformClick()
-                .txtCo.Text = "Pyrite"
+                .txtName.Text = "Pyrite"
                 .btnSave.PerformClick()
                 Assert.Contains("Pyrite", Column(.grdFields, 1))
                 ' Cancel puts the list back in browse state, with nothing to save
@@ -450,7 +450,7 @@ Public Class SetupTests
 
                 SelectRow(.grdFields, 1, "Pyrite")
                 .btnEdit.PerformClick()
-                .txtCo.Text = "Pyrrhotite"
+                .txtName.Text = "Pyrrhotite"
                 .btnSave.PerformClick()
                 Assert.Contains("Pyrrhotite", Column(.grdFields, 1))
                 Assert.DoesNotContain("Pyrite", Column(.grdFields, 1))

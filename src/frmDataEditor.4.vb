@@ -26,8 +26,8 @@ Partial Public Class frmDataEditor
             txtCollarXCollar2.Text = dr("xCollar2").ToString
             txtCollarYCollar2.Text = dr("yCollar2").ToString
             txtCollarZCollar2.Text = dr("zCollar2").ToString
-            cmbCollarUOM2.SelectedIndex = Me.cmbCollarUOM.Items.IndexOf(CType(dr("uomDesc2").ToString, String))
-            cmbCollarCoordSys2.SelectedIndex = Me.cmbCollarCoordSys.Items.IndexOf(CType(dr("coordSysDesc2").ToString, String))
+            cmbCollarUOM2.SelectedIndex = Me.cmbCollarUOM.Items.IndexOf(dr("uomDesc2").ToString)
+            cmbCollarCoordSys2.SelectedIndex = Me.cmbCollarCoordSys.Items.IndexOf(dr("coordSysDesc2").ToString)
             txtCollarDatumXY.Text = dr("datumXY").ToString
             txtCollarDatumZ.Text = dr("datumZ").ToString
             dtpCollarStart.Value = dr("startDtm")
@@ -39,11 +39,11 @@ Partial Public Class frmDataEditor
             cmbCollarSurveyCompany.SelectedIndex = Me.cmbCollarSurveyCompany.Items.IndexOf(dr("companyDesc"))
             cmbCollarSurveyMethod.SelectedIndex = Me.cmbCollarSurveyMethod.Items.IndexOf(dr("surveyMethodDesc"))
             txtCollarCasingSize.Text = dr("casingSize").ToString
-            cmbCollarCasingSizeUom.SelectedIndex = Me.cmbCollarCasingSizeUom.Items.IndexOf(CType(dr("casingSizeUomDesc").ToString, String))
+            cmbCollarCasingSizeUom.SelectedIndex = Me.cmbCollarCasingSizeUom.Items.IndexOf(dr("casingSizeUomDesc").ToString)
             txtCollarCasingLength.Text = dr("casingLength").ToString
-            cmbCollarCasingLengthUom.SelectedIndex = Me.cmbCollarCasingLengthUom.Items.IndexOf(CType(dr("casingLengthUomDesc").ToString, String))
+            cmbCollarCasingLengthUom.SelectedIndex = Me.cmbCollarCasingLengthUom.Items.IndexOf(dr("casingLengthUomDesc").ToString)
             txtCollarHoleDepth.Text = dr("holeDepth").ToString
-            cmbCollarHoleDepthUOM.SelectedIndex = Me.cmbCollarHoleDepthUOM.Items.IndexOf(CType(dr("holeDepthUomDesc").ToString, String))
+            cmbCollarHoleDepthUOM.SelectedIndex = Me.cmbCollarHoleDepthUOM.Items.IndexOf(dr("holeDepthUomDesc").ToString)
             chkCollarCapped.Checked = CType(dr("isCapped").ToString.ToUpper = "TRUE", Boolean)
             chkCollarMarked.Checked = CType(dr("isMarked").ToString.ToUpper = "TRUE", Boolean)
             chkCollarGrouted.Checked = CType(dr("isGrouted").ToString.ToUpper = "TRUE", Boolean)
@@ -433,9 +433,9 @@ Partial Public Class frmDataEditor
             txtCoreTo.Text = dr("dTo")
             txtCoreCoreSize.Text = dr("coreSize")
             txtCoreRemarks.Text = dr("remarks").ToString
-            cmbCoreContractor.SelectedIndex = Me.cmbCoreContractor.Items.IndexOf(CType(dr("companyDesc").ToString, String))
-            cmbCoreRodType.SelectedIndex = Me.cmbCoreRodType.Items.IndexOf(CType(dr("rodTypeDesc").ToString, String))
-            cmbCoreUOM.SelectedIndex = Me.cmbCoreUOM.Items.IndexOf(CType(dr("uomDesc").ToString, String))
+            cmbCoreContractor.SelectedIndex = Me.cmbCoreContractor.Items.IndexOf(dr("companyDesc").ToString)
+            cmbCoreRodType.SelectedIndex = Me.cmbCoreRodType.Items.IndexOf(dr("rodTypeDesc").ToString)
+            cmbCoreUOM.SelectedIndex = Me.cmbCoreUOM.Items.IndexOf(dr("uomDesc").ToString)
         End If
 
         dr.Close()

@@ -69,7 +69,7 @@ Public Class frmSetupLithology
             'Profile Color
             txtPColor.Text = adoRst("profileColor").ToString
             If txtPColor.Text = "0" Then
-                txtPColor.Text = CStr(0)
+                txtPColor.Text = "0"
             End If
             If adoRst("profileColor").ToString = "" Or adoRst("profileColor").ToString = "0" Then
                 txtPColor.BackColor = Color.Orange
@@ -233,9 +233,9 @@ Public Class frmSetupLithology
         txtLithology.Text = ""
         ' "0" here and in ImageLocation marks an empty entry that LoadFromDatabase and Save check
         ' for.
-        txtPColor.Text = CStr(0)
+        txtPColor.Text = "0"
         txtPColor.BackColor = Color.Orange
-        picPImage.ImageLocation = CStr(0)
+        picPImage.ImageLocation = "0"
         guLithologyCde = Guid.Empty
         gbSaved = True
         btnNew.Enabled = gbSaved

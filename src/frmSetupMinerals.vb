@@ -115,8 +115,6 @@ Public Class frmSetupMinerals
             sqlcmd = New SqlCommand()
             sqlcmd.Connection = sqlConnection1
 
-            Dim objGarsavo As New clsGarsavoSoftware
-
             ' An empty code means the entry is new and is inserted. Otherwise the row
             ' is updated using the code resolved when the item was loaded.
             If guMineralCde = Guid.Empty Then

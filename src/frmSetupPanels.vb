@@ -125,8 +125,6 @@ Public Class frmSetupPanels
             Dim oDatabaseCommand As New SqlClient.SqlCommand
             oDatabaseCommand.Connection = oDatabaseConnection
 
-            Dim clsGarsavoSoftware As New clsGarsavoSoftware
-
 
             ' No loaded key means a new entry, so it is inserted. Otherwise the entry
             ' identified by guPanelCde is updated.

@@ -95,7 +95,6 @@ Public Class frmSetupPersonTypes
             dbConn.Open()
             Dim sqlCmd As New SqlClient.SqlCommand
             sqlCmd.Connection = dbConn
-            Dim objGarsavo As New clsGarsavoSoftware
             ' No loaded code means the text is a new type and is inserted; otherwise the code
             ' captured when the type was loaded identifies the row to rename.
             If guPTypeCde = Guid.Empty Then

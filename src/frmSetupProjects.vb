@@ -117,7 +117,6 @@ Public Class frmSetupProjects
             Dim dbcCommand As New SqlClient.SqlCommand
             dbcCommand.Connection = dbcConnection
 
-            Dim clsSoftware As New clsGarsavoSoftware
             If guProjectCde = Guid.Empty Then
                 dbcCommand.CommandText = " spInsertProjects @Project, @UserCde "
                 dbcCommand.Parameters.AddWithValue("@Project", txtProject.Text)

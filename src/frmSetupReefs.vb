@@ -148,7 +148,6 @@ Public Class frmSetupReefs
         MyCommand = New SqlCommand
         MyCommand.Connection = MyConnection
 
-        Dim MyGarsavo As New clsGarsavoSoftware
         Dim ReefOrNot As String
 
         If Me.chkReef.Checked then

@@ -57,7 +57,7 @@ Public Class frmSetupStratigraphyTypes
                 myCommand.Parameters.AddWithValue("@stratTypeCde", grdStratTypes(0, grdStratTypes.CurrentRow.Index).Value.ToString)
                 myCommand.Parameters.AddWithValue("@stratNo", grdStratTypes(1, grdStratTypes.CurrentRow.Index).Value.ToString)
                 myCommand.Parameters.AddWithValue("@stratDesc", grdStratTypes(2, grdStratTypes.CurrentRow.Index).Value.ToString)
-                myCommand.Parameters.AddWithValue("@userCde", frmMain.guUserCde.ToString.ToString)
+                myCommand.Parameters.AddWithValue("@userCde", frmMain.guUserCde.ToString)
                 myCommand.ExecuteNonQuery()
             Catch ex As SqlException
                 MessageBox.Show(ex.Message, Me.Text)

@@ -56,7 +56,7 @@ Public Class frmSetupStratigraphyTypesEdit
             cmd.Parameters.AddWithValue("@SNo", txtSNo.Text)
             cmd.Parameters.AddWithValue("@SType", txtSType.Text)
             cmd.Parameters.AddWithValue("@PColor", IIf(txtPColor.Text = "", DBNull.Value, txtPColor.Text))
-            cmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString.ToString)
+            cmd.Parameters.AddWithValue("@UserCde", frmMain.guUserCde.ToString)
         Else
             cmd.CommandText = " spInsertStratigraphyTypes @SNo, @SType, @PColor, null, @UserCde "
             cmd.Parameters.AddWithValue("@SNo", txtSNo.Text)

@@ -107,7 +107,7 @@ Public Class frmSetupUnitsOfMeasuresTypes
         cmbUomT.Items.Clear()
 
         Do While locR.Read()
-            cmbUomT.Items.Add((locR(1).ToString))
+            cmbUomT.Items.Add(locR(1).ToString)
         Loop
         locR.Close()
         locConn.Close()
@@ -121,8 +121,6 @@ Public Class frmSetupUnitsOfMeasuresTypes
 
             Dim locCmd As SqlCommand = New SqlCommand
             locCmd.Connection = locConn
-
-            Dim locGarsavo As New clsGarsavoSoftware
 
             ' No loaded key means a new type, so it is inserted; otherwise the loaded key is
             ' updated.

@@ -93,8 +93,6 @@ Public Class frmSetupUserDefinedGeologyFields
             con.Open()
             Dim cmd As SqlCommand = New SqlCommand
             cmd.Connection = con
-            ' Now execute the query, so we can check for errors
-            Dim clsErrorCheck As New clsGarsavoSoftware
 
             'Add or save?
             Dim OldName As String
@@ -183,8 +181,6 @@ Public Class frmSetupUserDefinedGeologyFields
             con.Open()
             Dim cmd As SqlCommand = New SqlCommand
             cmd.Connection = con
-            ' Now execute the query, so we can check for errors
-            Dim clsErrorCheck As New clsGarsavoSoftware
 
             'Create stored procedure that deletes user defined object
 

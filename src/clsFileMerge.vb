@@ -175,7 +175,7 @@ Public Class clsFileMerge
         Return pgGrid.RowCount
     End Function
 
-    Private Sub ClearGrid(ByVal pgResult As DataGridView)
+    Friend Sub ClearGrid(ByVal pgResult As DataGridView)
         pgResult.DataSource = Nothing
         pgResult.Rows.Clear()
         pgResult.Columns.Clear()

@@ -102,9 +102,7 @@ Partial Public Class frmDataEditor
             If bWithGeology Then
                 Call oMerge.CopyGrid(frmDataEditorDesurvey.grdGeology, frmDataEditorDesurvey.grdAssayGeology, barDesurveyCurrent)
             Else
-                frmDataEditorDesurvey.grdAssayGeology.DataSource = Nothing
-                frmDataEditorDesurvey.grdAssayGeology.Rows.Clear()
-                frmDataEditorDesurvey.grdAssayGeology.Columns.Clear()
+                Call oMerge.ClearGrid(frmDataEditorDesurvey.grdAssayGeology)
             End If
         Else
             ' Only assay is included here, so the assay grid is the starting table.

@@ -165,7 +165,6 @@ Public Class frmSetupMinerals
         Dim iSelected As Integer = cmbMineral.SelectedIndex
         CheckSave()
         If cmbMineral.SelectedIndex <> iSelected Then
-            gbSaved = True
             cmbMineral.SelectedIndex = iSelected
         Else
             LoadFromDatabase()

@@ -140,7 +140,6 @@ Public Class frmSetupPersonTypes
         Dim iIndex As Integer = cmbType.SelectedIndex
         CheckSave()
         If cmbType.SelectedIndex <> iIndex Then
-            gbSaved = True
             cmbType.SelectedIndex = iIndex
         Else
             LoadFromDatabase()

@@ -7,11 +7,14 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class clsGarsavoSoftware
 
-    Public Function GetData(ByVal psSql As String, ByVal psConnectionString As String) As SqlDataReader
-        'Purpose: run a statement and return its reader, already moved to the first row
+    Public Function GetData(ByVal psSql As String, ByVal psConnectionString As String, ByVal ParamArray poParams() As Object) As SqlDataReader
+        'Purpose: run a statement, its values as parameters (name, value pairs), and return its reader, already moved to the first row
         Dim loConn As New SqlConnection(psConnectionString)
         loConn.Open()
         Dim loCmd As New SqlCommand(psSql, loConn)
+        For i As Integer = 0 To poParams.Length - 1 Step 2
+            loCmd.Parameters.AddWithValue(poParams(i), poParams(i + 1))
+        Next
         Dim loReader As SqlDataReader = loCmd.ExecuteReader(CommandBehavior.CloseConnection)
         loReader.Read()
         Return loReader

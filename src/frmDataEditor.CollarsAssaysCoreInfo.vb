@@ -12,7 +12,7 @@ Partial Public Class frmDataEditor
 
         Try
 
-            dr = bi.GetData("spGetCollars NULL, '" & grdCollars.Item(1, grdCollars.CurrentRow.Index).Value.ToString & "', NULL, NULL", frmMain.gsDataConnectionString)
+            dr = bi.GetData("spGetCollars NULL, @boreholeID, NULL, NULL", frmMain.gsDataConnectionString, "@boreholeID", grdCollars.Item(1, grdCollars.CurrentRow.Index).Value.ToString)
             guCollarCde = dr("collarCde")
             txtCollarBoreholeID.Text = dr("boreholeOriginalID")
             txtCollarDeflectionID.Text = dr("deflectionID")

@@ -95,10 +95,11 @@ Public Class DataEditorTests
 #Region "Collars"
     <Fact>
     Public Sub CollarIsSavedListedChangedAndDeleted()
-        Dim lsId = MakeCollar("DEC1")
+        ' A borehole ID with an apostrophe is shown as typed
+        Dim lsId = MakeCollar("DE'C1")
         Dim ed = Forms.frmDataEditor
         Dim luCde = ed.guCollarCde
-        Assert.Equal("DEC1", ed.txtCollarBoreholeID.Text)
+        Assert.Equal("DE'C1", ed.txtCollarBoreholeID.Text)
         Assert.Equal("1500.25", ed.txtCollarXCollar.Text)
         Assert.Equal(ed.cmbCollarBoreholeType.Items(0), ed.cmbCollarBoreholeType.Text)
         Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM Collars WHERE boreholeID = @p0 AND NOT deleted", lsId)))

@@ -119,6 +119,13 @@ Partial Public Class frmDataEditor
             cmbGeologyOccurrence.SelectedIndex = cmbGeologyOccurrence.Items.IndexOf(sdrGetData.Item("occurrenceDesc").ToString)
             cmbGeologyGrading.SelectedIndex = cmbGeologyGrading.Items.IndexOf(sdrGetData.Item("gradingDesc").ToString)
             cmbGeologyContact.SelectedIndex = cmbGeologyContact.Items.IndexOf(sdrGetData.Item("contactDesc").ToString)
+            txtGeologyMaxPebbleSize.Text = sdrGetData.Item("maxPebbleSize").ToString
+            txtGeologyAmount.Text = sdrGetData.Item("amount").ToString
+            txtGeology10Largest.Text = sdrGetData.Item("largestPebbles").ToString
+            txtGeologyMaxSize.Text = sdrGetData.Item("maxSize").ToString
+            txtGeologySandSilt.Text = sdrGetData.Item("sandSiltFraction").ToString
+            txtUnitNo.Text = sdrGetData.Item("unitNo").ToString
+            cmbGeologyStratType.SelectedIndex = cmbGeologyStratType.Items.IndexOf(sdrGetData.Item("stratDesc").ToString)
         End If
         sdrGetData.Close()
         gbGeologyNew = False
@@ -148,6 +155,13 @@ Partial Public Class frmDataEditor
         cmbGeologyOccurrence.SelectedIndex = -1
         cmbGeologyGrading.SelectedIndex = -1
         cmbGeologyContact.SelectedIndex = -1
+        txtGeologyMaxPebbleSize.Text = ""
+        txtGeologyAmount.Text = ""
+        txtGeology10Largest.Text = ""
+        txtGeologyMaxSize.Text = ""
+        txtGeologySandSilt.Text = ""
+        txtUnitNo.Text = ""
+        cmbGeologyStratType.SelectedIndex = -1
         txtGeologyFrom.Select()
     End Sub
 

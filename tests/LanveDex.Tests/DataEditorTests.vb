@@ -344,11 +344,14 @@ Public Class DataEditorTests
         ed.cmbGeologyReef.SelectedIndex = ed.cmbGeologyReef.Items.IndexOf("Main Reef")
         ed.cmbGeologyLithology.SelectedIndex = ed.cmbGeologyLithology.Items.IndexOf("Conglomerate")
         ed.cmbGeologyGeologist.SelectedIndex = ed.cmbGeologyGeologist.Items.IndexOf(Geologist)
+        ed.txtGeologyAmount.Text = "5"
         ed.btnGeologyApply.PerformClick()
         Pump()
         Assert.Equal({"Conglomerate"}, Values(ed.grdGeology, "lithologyDesc"))
+        Assert.Equal("", ed.txtGeologyAmount.Text)
         ClickRow(ed.grdGeology, 0)
         Assert.Equal("4.2", ed.txtGeologyTo.Text)
+        Assert.Equal("5", ed.txtGeologyAmount.Text)
         Assert.Equal(Geologist, ed.cmbGeologyGeologist.Text)
         Assert.Equal("Main Reef", ed.cmbGeologyReef.Text)
         Dim luGeology = ed.guGeologyCde

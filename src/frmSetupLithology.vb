@@ -98,6 +98,8 @@ Public Class frmSetupLithology
                 fs.Close()
 
                 picPImage.ImageLocation = sFileName
+            Else
+                picPImage.ImageLocation = "0"
             End If
 
         End If

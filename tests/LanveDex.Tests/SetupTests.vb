@@ -177,6 +177,9 @@ Public Class SetupTests
                 .btnColor.PerformClick()
                 Assert.Equal(Color.Red.ToArgb.ToString, .txtPColor.Text)
                 Assert.Equal(lbPng, File.ReadAllBytes(.picPImage.ImageLocation))
+                ' An item without a picture shows none, so its save stores none
+                Pick(.cmbLithology, "Shale")
+                Assert.Equal("0", .picPImage.ImageLocation)
             Finally
                 .Close()
             End Try

@@ -206,8 +206,8 @@ Public Class frmSetupReefs
         txtColor.Text = cdColor.Color.ToArgb()
         txtColor.BackColor = cdColor.Color
 
-        ' The text change above does not go through ChangeMade, so the unsaved flag is set here.
-        gbSaved = False
+        ' The text change above does not go through ChangeMade, so it is called here.
+        Call ChangeMade()
 
     End Sub
 

@@ -187,6 +187,23 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub ReefColourPickedAloneIsSaved()
+        Open("mnuSetupReefs", "frmSetupReefs")
+        With Forms.frmSetupReefs
+            Try
+                Pick(.cmbReef, "FWQ")
+                .cdColor.Color = Color.Red
+                Answer("OK")
+                .btnColor.PerformClick()
+                .btnSave.PerformClick()
+                Assert.Equal(Color.Red.ToArgb, CInt(Scalar("SELECT reefColor FROM Reefs WHERE reefDesc = @p0", "FWQ")))
+            Finally
+                .Close()
+            End Try
+        End With
+    End Sub
+
+    <Fact>
     Public Sub StratigraphyTypesAddEditAndDeleteThroughTheEditForm()
         Dim lsPng As String = WritePng(Color.Blue)
         Dim lbPng As Byte() = File.ReadAllBytes(lsPng)

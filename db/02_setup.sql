@@ -526,14 +526,6 @@ RETURNS void LANGUAGE sql AS $$
     WHERE stratTypeCde = pStratTypeCde AND coalesce(pDeleted, 0) <> 1;
 $$;
 
-CREATE OR REPLACE FUNCTION spUpdateStratigraphyTypes(pStratTypeCde uuid, pStratNo text, pStratDesc text, pUserCde uuid, pDeleted integer)
-RETURNS void LANGUAGE sql AS $$
-    UPDATE StratigraphyTypes SET deleted = true, userCde = pUserCde, userDtm = now()
-    WHERE stratTypeCde = pStratTypeCde AND pDeleted = 1;
-    UPDATE StratigraphyTypes SET stratNo = pStratNo, stratDesc = pStratDesc, userCde = pUserCde, userDtm = now()
-    WHERE stratTypeCde = pStratTypeCde AND coalesce(pDeleted, 0) <> 1;
-$$;
-
 CREATE OR REPLACE FUNCTION spUpdateStratigraphyTypesImage(pStratTypeCde uuid, pImage bytea)
 RETURNS void LANGUAGE sql AS $$
     UPDATE StratigraphyTypes SET profileImage = pImage, userDtm = now() WHERE stratTypeCde = pStratTypeCde;

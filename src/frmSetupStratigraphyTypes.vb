@@ -50,7 +50,7 @@ Public Class frmSetupStratigraphyTypes
                 myConnection.Open()
                 Dim myCommand As New SqlClient.SqlCommand
                 myCommand.Connection = myConnection
-                myCommand.CommandText = "EXEC spUpdateStratigraphyTypes @stratTypeCde, @stratNo, @stratDesc, @userCde, 1"
+                myCommand.CommandText = "EXEC spUpdateStratigraphyTypes @stratTypeCde, @stratNo, @stratDesc, NULL, @userCde, 1"
                 ' Columns 0, 1 and 2 are stratTypeCde (hidden), stratNo and stratDesc in the
                 ' designer's column order, so reordering the grid columns changes which values are
                 ' sent here.

@@ -56,7 +56,7 @@ Partial Public Class frmDataEditor
         ' The grids here are handled as if their last row were the blank new row, so a RowCount of
         ' 1 counts as no selection.
         If pgGridToCheck.RowCount > 1 Then
-            If pgGridToCheck.Item(0, pgGridToCheck.CurrentRow.Index).Value.ToString = "" Then
+            If Convert.ToString(pgGridToCheck.Item(0, pgGridToCheck.CurrentRow.Index).Value) = "" Then
                 UserHasSelectedAGridRow = False
             End If
 

@@ -8,12 +8,12 @@ Imports System.Data.SqlClient
 Public Class clsGarsavoSoftware
 
     Public Function GetData(ByVal psSql As String, ByVal psConnectionString As String, ByVal ParamArray poParams() As Object) As SqlDataReader
-        'Purpose: run a statement, its values as parameters (name, value pairs), and return its reader, already moved to the first row
+        'Purpose: run a statement, its values as parameters (name, value pairs, Nothing as NULL), and return its reader, already moved to the first row
         Dim loConn As New SqlConnection(psConnectionString)
         loConn.Open()
         Dim loCmd As New SqlCommand(psSql, loConn)
         For i As Integer = 0 To poParams.Length - 1 Step 2
-            loCmd.Parameters.AddWithValue(poParams(i), poParams(i + 1))
+            loCmd.Parameters.AddWithValue(poParams(i), If(poParams(i + 1), DBNull.Value))
         Next
         Dim loReader As SqlDataReader = loCmd.ExecuteReader(CommandBehavior.CloseConnection)
         loReader.Read()
@@ -79,15 +79,8 @@ Public Class clsGarsavoSoftware
     Private Function LookupValue(ByVal psSql As String, ByVal piColumn As Integer, ByVal ParamArray poParams() As Object) As Object
         'Runs a spGetX call with its values as parameters (name, value pairs) and returns column
         'piColumn of the first row, or Nothing when there is none
-        Using loConn As New SqlConnection(frmMain.gsDataConnectionString)
-            loConn.Open()
-            Dim loCmd As New SqlCommand(psSql, loConn)
-            For i As Integer = 0 To poParams.Length - 1 Step 2
-                loCmd.Parameters.AddWithValue(poParams(i), If(poParams(i + 1), DBNull.Value))
-            Next
-            Using loReader As SqlDataReader = loCmd.ExecuteReader()
-                If loReader.Read() AndAlso Not IsDBNull(loReader(piColumn)) Then Return loReader(piColumn)
-            End Using
+        Using loReader As SqlDataReader = GetData(psSql, frmMain.gsDataConnectionString, poParams)
+            If loReader.HasRows AndAlso Not IsDBNull(loReader(piColumn)) Then Return loReader(piColumn)
         End Using
         Return Nothing
     End Function

@@ -146,7 +146,7 @@ Public Class clsDesurveyCalcs
         For iRowIndex As Integer = 0 To pgTableToDesurvey.RowCount - 2
             ' A row with no bearing is treated as vertical: bearing 0 and dip 90 are written back
             ' into the grid before use.
-            If pgTableToDesurvey.Item(iBearingColumn, iRowIndex).Value = Nothing Then
+            If pgTableToDesurvey.Item(iBearingColumn, iRowIndex).Value Is Nothing Then
                 pgTableToDesurvey.Item(iBearingColumn, iRowIndex).Value = 0
                 pgTableToDesurvey.Item(iDipColumn, iRowIndex).Value = 90
             End If

@@ -56,9 +56,10 @@ Public Class DesurveyTests
         Exec("spInsertSurveyDownhole", 9, True, puCollar, prDepth, Metre(), prBearing, prDip, 0.0)
     End Sub
 
-    ' Hole DSV-A at (1000, 2000, 500): three assays, two geology intervals, a vertical survey at 10 m,
-    ' one core info, recovery and stratigraphy interval. Hole DSV-B at (3000, 4000, 600): two assays,
-    ' one geology interval, inclined surveys at 3 m and 6 m. Each assay has two grades.
+    ' Hole DSV-A at (1000, 2000, 500): three assays, two geology intervals, a survey at 10 m due
+    ' north (bearing 0) dipping 45, one core info, recovery and stratigraphy interval. Hole DSV-B at
+    ' (3000, 4000, 600): two assays, one geology interval, inclined surveys at 3 m and 6 m. Each assay
+    ' has two grades.
     Private Shared Sub MakeHoles()
         SignIn()
         If gbHolesMade Then Return
@@ -76,7 +77,7 @@ Public Class DesurveyTests
         NewGeology(luA, 0, 4, 2.7)
         NewGeology(luA, 4, 10, 2.9)
         NewGeology(luB, 0, 6, 3.1)
-        NewSurvey(luA, 10, 0, 90)
+        NewSurvey(luA, 10, 0, 45)
         NewSurvey(luB, 3, 45, 60)
         NewSurvey(luB, 6, 50, 55)
         Exec("spInsertCoreInfo", 9, True, luA, 0.0, 10.0, Metre(), "NQ")
@@ -157,8 +158,11 @@ Public Class DesurveyTests
         Assert.Equal(3000 + 1.5 * Math.Sqrt(0.5), CDbl(Cell(lg, "X End", 3)), 6)
         Assert.Equal(4000 + 1.5 * Math.Sqrt(0.5), CDbl(Cell(lg, "Y End", 3)), 6)
         Assert.Equal(600 - 3 * Math.Sqrt(3) / 2, CDbl(Cell(lg, "Z End", 3)), 6)
-        ' DSV-A is vertical: X and Y stay at the collar and Z goes down by the depth
-        Assert.Equal({1000.0, 2000.0, 490.0}, {CDbl(Cell(lg, "X End", 2)), CDbl(Cell(lg, "Y End", 2)), Math.Round(CDbl(Cell(lg, "Z End", 2)), 6)})
+        ' DSV-A runs due north at 45: X stays at the collar, and over 10 m Y goes north and Z goes down
+        ' by 10 sin 45
+        Assert.Equal(1000.0, CDbl(Cell(lg, "X End", 2)), 6)
+        Assert.Equal(2000 + 10 * Math.Sqrt(0.5), CDbl(Cell(lg, "Y End", 2)), 6)
+        Assert.Equal(500 - 10 * Math.Sqrt(0.5), CDbl(Cell(lg, "Z End", 2)), 6)
     End Sub
 
     <Fact>

@@ -111,7 +111,7 @@ Partial Class frmSetupPersons
         '
         Me.txtSurname.BackColor = System.Drawing.Color.Orange
         Me.txtSurname.Location = New System.Drawing.Point(22, 205)
-        Me.txtSurname.MaxLength = 8
+        Me.txtSurname.MaxLength = 24
         Me.txtSurname.Name = "txtSurname"
         Me.txtSurname.Size = New System.Drawing.Size(199, 20)
         Me.txtSurname.TabIndex = 2
@@ -129,7 +129,7 @@ Partial Class frmSetupPersons
         '
         Me.txtFirstName.BackColor = System.Drawing.Color.Orange
         Me.txtFirstName.Location = New System.Drawing.Point(239, 205)
-        Me.txtFirstName.MaxLength = 8
+        Me.txtFirstName.MaxLength = 24
         Me.txtFirstName.Name = "txtFirstName"
         Me.txtFirstName.Size = New System.Drawing.Size(206, 20)
         Me.txtFirstName.TabIndex = 3

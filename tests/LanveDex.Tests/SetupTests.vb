@@ -362,27 +362,28 @@ Public Class SetupTests
         Open("mnuSetupPersons", "frmSetupPersons")
         With Forms.frmSetupPersons
             Try
-                .txtSurname.Text = "Mokoena"
-                .txtFirstName.Text = "Thabo"
+                TypeKeys(.txtSurname, "Mokoena-Mahlangu")
+                TypeKeys(.txtFirstName, "Thabo")
                 Pick(.cmbType, "Geologist")
                 Pick(.cmbCompany, "Assay Laboratory")
                 Pick(.cmbUser, "admin")
                 .btnSave.PerformClick()
-                Assert.Contains("Mokoena, Thabo", Listed(.cmbPerson))
+                Assert.Contains("Mokoena-Mahlangu, Thabo", Listed(.cmbPerson))
 
-                Pick(.cmbPerson, "Mokoena, Thabo")
-                Assert.Equal({"Mokoena", "Thabo", "Geologist", "Assay Laboratory", "admin"},
+                Pick(.cmbPerson, "Mokoena-Mahlangu, Thabo")
+                Assert.Equal({"Mokoena-Mahlangu", "Thabo", "Geologist", "Assay Laboratory", "admin"},
                              {.txtSurname.Text, .txtFirstName.Text, .cmbType.Text, .cmbCompany.Text, .cmbUser.Text})
-                .txtFirstName.Text = "Thabang"
+                .txtFirstName.Clear()
+                TypeKeys(.txtFirstName, "Nomathemba")
                 .btnSave.PerformClick()
-                Assert.Contains("Mokoena, Thabang", Listed(.cmbPerson))
-                Assert.DoesNotContain("Mokoena, Thabo", Listed(.cmbPerson))
+                Assert.Contains("Mokoena-Mahlangu, Nomathemba", Listed(.cmbPerson))
+                Assert.DoesNotContain("Mokoena-Mahlangu, Thabo", Listed(.cmbPerson))
 
-                Pick(.cmbPerson, "Mokoena, Thabang")
+                Pick(.cmbPerson, "Mokoena-Mahlangu, Nomathemba")
                 Answer("Yes")
                 .btnDelete.PerformClick()
-                Assert.DoesNotContain("Mokoena, Thabang", Listed(.cmbPerson))
-                Assert.True(IsDeleted("Persons", "firstName", "Thabang"))
+                Assert.DoesNotContain("Mokoena-Mahlangu, Nomathemba", Listed(.cmbPerson))
+                Assert.True(IsDeleted("Persons", "firstName", "Nomathemba"))
             Finally
                 .Close()
             End Try

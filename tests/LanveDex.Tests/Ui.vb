@@ -50,6 +50,14 @@ Friend Module Ui
         Next
     End Sub
 
+    ' Types psText into the box as keys pressed, so the box's own limits apply as they do to a user
+    Public Sub TypeKeys(ByVal poBox As TextBox, ByVal psText As String)
+        Dim loWndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each lcKey As Char In psText
+            loWndProc.Invoke(poBox, {Message.Create(poBox.Handle, &H102, New IntPtr(AscW(lcKey)), IntPtr.Zero)})
+        Next
+    End Sub
+
     Private Sub goTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles goTimer.Tick
         Dim loModal As Form = Nothing
         For Each loForm As Form In Application.OpenForms
